@@ -1,0 +1,56 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents OpenFileChooser As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents FolderChooser As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents ColorChooser As System.Windows.Forms.ColorDialog
+    Friend WithEvents RefreshTimer As System.Windows.Forms.Timer
+    Friend WithEvents ItemContextMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents FirstMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SecondMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ThirdMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SecondContextMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents FourthMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FifthMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SixthMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SeventhMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EighthMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NinthMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StatusLabel As System.Windows.Forms.Label
+    Friend WithEvents WorkerOne As System.ComponentModel.BackgroundWorker
+    Friend WithEvents WorkerTwo As System.ComponentModel.BackgroundWorker
+    Friend WithEvents FirstPanel As System.Windows.Forms.Panel
+    Friend WithEvents SecondPanel As System.Windows.Forms.Panel
+    Friend WithEvents ThirdPanel As System.Windows.Forms.Panel
+    Friend WithEvents FourthPanel As System.Windows.Forms.Panel
+    Friend WithEvents FifthPanel As System.Windows.Forms.Panel
+    Friend WithEvents SixthPanel As System.Windows.Forms.Panel
+    Friend WithEvents SeventhPanel As System.Windows.Forms.Panel
+    Friend WithEvents EighthPanel As System.Windows.Forms.Panel
+    Friend WithEvents CaptionLabel As System.Windows.Forms.Label
+    Friend WithEvents NinthPanel As System.Windows.Forms.Panel
+    Friend WithEvents FirstCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents SecondCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents FirstButton As System.Windows.Forms.Button
+    Friend WithEvents SecondButton As System.Windows.Forms.Button
+    Friend WithEvents ThirdButton As System.Windows.Forms.Button
+    Friend WithEvents InputTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ThirdCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents LayoutTable As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents MainMenuStrip As System.Windows.Forms.MenuStrip
+    Friend WithEvents RootMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RootMenuItemTwo As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RootMenuItemThree As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuSeparatorOne As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents RootMenuItemFour As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RootMenuItemFive As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RootMenuItemSix As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RootMenuItemSeven As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RootMenuItemEight As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RootMenuItemNine As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuSeparatorTwo As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents RootMenuItemTen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LayoutTableTwo As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents FooterPanel As System.Windows.Forms.Panel
+    Friend WithEvents FooterLabel As System.Windows.Forms.Label
+End Class
