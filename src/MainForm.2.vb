@@ -43,7 +43,7 @@ Partial Public Class MainForm
             Exit Sub
         End If
 
-        Label4.Text = StringTable.GetString73()
+        ProgressLabel.Text = StringTable.GetString73()
         StatusTimeLabel.Text = StringTable.GetString74()
 
         ' The panels are widened and DoEvents lets them paint before BeginUpdate freezes the list.
@@ -57,7 +57,7 @@ Partial Public Class MainForm
             AddFilesToList()
             _foundFiles = Nothing
         End If
-        Label8.Text = StringTable.GetString75() & ItemList.Items.Count
+        ToolLabel.Text = StringTable.GetString75() & ItemList.Items.Count
         FilterPanel.Width = 0
         GetMainPanel.Width = 0
         ItemList.EndUpdate()
@@ -65,7 +65,7 @@ Partial Public Class MainForm
     Private Sub OnOpenFilesClick(ByVal sender As Object, ByVal e As EventArgs)
         SecondPanel.Visible = False
         SelectFiles()
-        Label4.Text = StringTable.GetString37()
+        ProgressLabel.Text = StringTable.GetString37()
         StatusTimeLabel.Text = StringTable.GetString76()
     End Sub
     Private Sub AddFilesToList()
@@ -124,6 +124,9 @@ Partial Public Class MainForm
         Next
     End Sub
 
+    Private Delegate Sub AddItemHandler(ByVal sender As Object, ByVal id As Integer, ByVal displayname As String, ByVal SourceFullPath As String)
+    Private Delegate Sub ItemEventHandler(ByVal sender As Object, ByVal target As Object, ByVal text As String)
+
     Private Sub AddListItem(ByVal sender As Object, ByVal id As Integer, ByVal displayname As String, ByVal SourceFullPath As String)
         ' When the property read by name on the sender returns True, the same call is repeated
         ' through Me.Invoke on the form's thread. AddFilesToList also runs inside the scan worker,
@@ -160,7 +163,7 @@ Partial Public Class MainForm
         SecondPanel.Visible = False
 
         BrowseFolder()
-        Label4.Text = StringTable.GetString37()
+        ProgressLabel.Text = StringTable.GetString37()
         StatusTimeLabel.Text = StringTable.GetString76()
 
     End Sub
@@ -171,18 +174,18 @@ Partial Public Class MainForm
         ' message.
         FolderChooser.SelectedPath = StringTable.GetString37()
         FolderChooser.ShowDialog()
-        lblDisplaySourceFolder.Text = FolderChooser.SelectedPath
+        HintLabel.Text = FolderChooser.SelectedPath
 
-        If lblDisplaySourceFolder.Text = StringTable.GetString37() Then
+        If HintLabel.Text = StringTable.GetString37() Then
             MsgBox(StringTable.GetString95(), MsgBoxStyle.OkOnly)
         Else
             ' With the box unchecked, the options frame is shown 210 above and 200 left of the
             ' form's centre. The scan then starts from OnScanFolderClick.
             If VisibleCheckBox.Checked = False Then
-                FileListFrame.Top = (Me.Height / 2) - 210
-                FileListFrame.Left = (Me.Width / 2) - 200
-                FileListFrame.BringToFront()
-                FileListFrame.Visible = True
+                SettingsPanel.Top = (Me.Height / 2) - 210
+                SettingsPanel.Left = (Me.Width / 2) - 200
+                SettingsPanel.BringToFront()
+                SettingsPanel.Visible = True
             Else
                 ScanFolder()
 
@@ -191,15 +194,15 @@ Partial Public Class MainForm
         End If
     End Sub
     Private Sub ScanFolder()
-        FileListFrame.Visible = False
-        Label4.Text = StringTable.GetString73()
+        SettingsPanel.Visible = False
+        ProgressLabel.Text = StringTable.GetString73()
         StatusTimeLabel.Text = StringTable.GetString74()
         FilterPanel.Width = 300
         GetMainPanel.Width = 150
         Application.DoEvents()
         CancelRequested = False
         ItemList.BeginUpdate()
-        If System.IO.Directory.Exists(lblDisplaySourceFolder.Text) Then
+        If System.IO.Directory.Exists(HintLabel.Text) Then
             Dim nestedlevel As Integer
             Dim customà As String = StringTable.GetString96()
 
@@ -223,7 +226,7 @@ Partial Public Class MainForm
                 Dim doneFolders = New List(Of String)
                 Dim curIndex = 0
                 Dim numFolders = 0
-                doneFolders.Add(lblDisplaySourceFolder.Text)
+                doneFolders.Add(HintLabel.Text)
                 numFolders = 1
                 curIndex = 0
 
@@ -266,7 +269,7 @@ Partial Public Class MainForm
                     If CancelRequested Then Exit Do
                 Loop While curIndex < numFolders
             Else
-                _foundFiles = CustomDirectory.GetFiles(lblDisplaySourceFolder.Text, customà.Replace(StringTable.GetString97(), StringTable.GetString98()), nestedlevel)
+                _foundFiles = CustomDirectory.GetFiles(HintLabel.Text, customà.Replace(StringTable.GetString97(), StringTable.GetString98()), nestedlevel)
 
                 If _foundFiles.Length > 0 Then
                     WorkerOne.RunWorkerAsync()
@@ -287,12 +290,12 @@ Partial Public Class MainForm
             Exit Sub
         End If
 
-        Label8.Text = StringTable.GetString75() & ItemList.Items.Count
+        ToolLabel.Text = StringTable.GetString75() & ItemList.Items.Count
         FilterPanel.Width = 0
         GetMainPanel.Width = 0
         ItemList.EndUpdate()
 
-        Label4.Text = StringTable.GetString37()
+        ProgressLabel.Text = StringTable.GetString37()
         StatusTimeLabel.Text = StringTable.GetString76()
 
     End Sub
@@ -309,7 +312,7 @@ Partial Public Class MainForm
         ScanFolder()
     End Sub
     Private Sub OnHideProgressPanel(ByVal sender As Object, ByVal e As EventArgs)
-        FileListFrame.Visible = False
+        SettingsPanel.Visible = False
     End Sub
 #End Region
     Private Sub OnClearListClick(ByVal sender As Object, ByVal e As EventArgs)
@@ -325,7 +328,7 @@ Partial Public Class MainForm
             End If
         End If
 
-        Label8.Text = StringTable.GetString75() & ItemList.Items.Count
+        ToolLabel.Text = StringTable.GetString75() & ItemList.Items.Count
     End Sub
     Private Sub OnRemoveSelectedClick(ByVal sender As Object, ByVal e As EventArgs)
         SecondPanel.Visible = False
@@ -353,7 +356,7 @@ Partial Public Class MainForm
         If ItemList.Items.Count = 0 Then
             HelpButton.Enabled = False
         End If
-        Label8.Text = StringTable.GetString75() & ItemList.Items.Count
+        ToolLabel.Text = StringTable.GetString75() & ItemList.Items.Count
     End Sub
 
     Private Sub OnListKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
@@ -365,7 +368,7 @@ Partial Public Class MainForm
                 ItemList.Items.Remove(item)
             Next
         End If
-        Label8.Text = StringTable.GetString75() & ItemList.Items.Count
+        ToolLabel.Text = StringTable.GetString75() & ItemList.Items.Count
     End Sub
 
 #Region " Custom Settings "
@@ -508,7 +511,7 @@ Partial Public Class MainForm
             _currentItem = item
             item.SubItems(2).Text = StringTable.GetString120()
             StatusTimeLabel.Text = StringTable.GetString74() & item.Text & StringTable.GetString121() & CStr(item.Index + 1) & StringTable.GetString122() & CStr(ItemList.Items.Count)
-            Label4.Text = StringTable.GetString74() & CStr(CurrentIndex) & StringTable.GetString123() & CStr(ItemList.Items.Count)
+            ProgressLabel.Text = StringTable.GetString74() & CStr(CurrentIndex) & StringTable.GetString123() & CStr(ItemList.Items.Count)
             StartTime = Now
 
 
@@ -603,14 +606,46 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub RunQueuedWork()
+    Private Sub RunQueuedWork() Handles WorkerTwo.DoWork
         ProcessSelectedFile()
+    End Sub
+
+    ''' <summary>
+    ''' The presentation application's file format number for an OpenDocument presentation.
+    ''' </summary>
+    Private Const SaveAsOpenDocumentPresentation As Integer = 35
+
+    ''' <summary>
+    ''' Converts _currentFileName2 on WorkerTwo's thread. The output is named after the source plus
+    ''' DetailTextBox's suffix, in InputTextBox's folder when ThirdCheckBox is checked, else (or when
+    ''' SecondCheckBox is checked) beside the source. An existing output is overwritten only when
+    ''' FirstCheckBox is checked. Any failure sets _errorOccurred.
+    ''' </summary>
+    Private Sub ProcessSelectedFile()
+        Try
+            _outputFolder = Path.GetDirectoryName(_currentFileName2)
+            If ThirdCheckBox.Checked And Not SecondCheckBox.Checked Then _outputFolder = InputTextBox.Text
+            Dim target As String = Path.Combine(_outputFolder, Path.GetFileNameWithoutExtension(_currentFileName2) & DetailTextBox.Text & StringTable.GetString342())
+            If File.Exists(target) And Not FirstCheckBox.Checked Then
+                SetItemProperty(ItemList, _currentItem.SubItems(2), StringTable.GetString128())
+                _errorOccurred = True
+                Exit Sub
+            End If
+
+            If _comApp Is Nothing Then _comApp = CreateObject(StringTable.GetString341())
+            SendFileToComApp()
+            _comBook.SaveAs(target, SaveAsOpenDocumentPresentation)
+            _comBook.Close()
+        Catch ex As Exception
+            _errorOccurred = True
+        End Try
     End Sub
 
     Private Sub SendFileToComApp()
         ' The single argument is the file name joined with _replaceText. It is passed under the
-        ' parameter name in the last array, not by position.
-        _comApp.GetType().InvokeMember(StringTable.GetString131(), BindingFlags.InvokeMethod, Nothing, _comApp, New Object() {_currentFileName2 & _replaceText}, Nothing, Nothing, New String() {StringTable.GetString132()})
+        ' parameter name in the last array, not by position. The opened presentation goes into
+        ' _comBook.
+        _comBook = _comApp.GetType().InvokeMember(StringTable.GetString131(), BindingFlags.InvokeMethod, Nothing, _comApp, New Object() {_currentFileName2 & _replaceText}, Nothing, Nothing, New String() {StringTable.GetString132()})
     End Sub
 #End Region
 End Class

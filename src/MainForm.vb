@@ -86,7 +86,6 @@ Partial Public Class MainForm
     Friend WithEvents _findAllLinesMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents _findMultiLineMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents _findAnyCaseMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _progressLabel As System.Windows.Forms.Label
     ''' <summary>
     ''' BackgroundWorker runs DoWork on a thread-pool thread, so a DoWork handler must not touch
     ''' these controls directly. ProgressChanged and RunWorkerCompleted come back on the UI thread
@@ -110,13 +109,11 @@ Partial Public Class MainForm
     Friend WithEvents _panel8 As System.Windows.Forms.Panel
     Friend WithEvents _overwriteCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents _sameFolderCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents _cancelButton As System.Windows.Forms.Button
     Friend WithEvents _targetFolderButton As System.Windows.Forms.Button
     Friend WithEvents _processButton As System.Windows.Forms.Button
     Friend WithEvents _targetFolderTextBox As System.Windows.Forms.TextBox
     Friend WithEvents _targetFolderCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents _mainTableLayout As System.Windows.Forms.TableLayoutPanel
-    Friend WithEvents _mainMenuStrip As System.Windows.Forms.MenuStrip
     Friend WithEvents _fileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents _addFilesMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents _addFolderMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -131,7 +128,6 @@ Partial Public Class MainForm
     Friend WithEvents _toolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents _tableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents _filesPanel As System.Windows.Forms.Panel
-    Friend WithEvents _label3 As System.Windows.Forms.Label
     Friend WithEvents _tableLayoutPanel3 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents _addFilesButton As System.Windows.Forms.Button
     Friend WithEvents _addFolderButton As System.Windows.Forms.Button
@@ -146,7 +142,6 @@ Partial Public Class MainForm
     Friend WithEvents _statusStrip As System.Windows.Forms.StatusStrip
     Friend WithEvents _statusLabel1 As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents _statusLabel2 As System.Windows.Forms.ToolStripStatusLabel
-    Friend WithEvents _statusLabel As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents _folderOptionButton As System.Windows.Forms.Button
     Friend WithEvents _openTargetButton As System.Windows.Forms.Button
     Friend WithEvents _panel6 As System.Windows.Forms.Panel
@@ -186,10 +181,12 @@ Partial Public Class MainForm
     Friend WithEvents _processStatusLabel As System.Windows.Forms.Label
     Friend WithEvents _label11 As System.Windows.Forms.Label
     Friend WithEvents _mainPanel2 As System.Windows.Forms.Panel
-    Friend WithEvents _stopButton As System.Windows.Forms.Button
     Friend WithEvents _settingsButton As System.Windows.Forms.Button
     Friend WithEvents _otpPanel As System.Windows.Forms.Panel
     Friend WithEvents _label6 As System.Windows.Forms.Label
     Friend WithEvents _detailLabel As System.Windows.Forms.Label
 
+End Class
+
+Friend Class FindOptions
 End Class
