@@ -62,7 +62,7 @@ Partial Public Class MainForm
         GetMainPanel.Width = 0
         ItemList.EndUpdate()
     End Sub
-    Private Sub OnOpenFilesClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnOpenFilesClick(ByVal sender As Object, ByVal e As EventArgs) Handles StartButton.Click, RootMenuItemTwo.Click
         SecondPanel.Visible = False
         SelectFiles()
         ProgressLabel.Text = StringTable.GetString37()
@@ -159,7 +159,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub OnFolderBrowseClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnFolderBrowseClick(ByVal sender As Object, ByVal e As EventArgs) Handles StopButton.Click, RootMenuItemThree.Click, ApplyButton.Click
         SecondPanel.Visible = False
 
         BrowseFolder()
@@ -304,18 +304,24 @@ Partial Public Class MainForm
     ''' This runs on the worker thread, which is why AddListItem and SetItemProperty marshal to the
     ''' form.
     ''' </summary>
-    Private Sub OnScanWorkerDoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+    Private Sub OnScanWorkerDoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles WorkerOne.DoWork
         AddFilesToList()
     End Sub
 
-    Private Sub OnScanFolderClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnScanFolderClick(ByVal sender As Object, ByVal e As EventArgs) Handles CancelButton.Click
         ScanFolder()
     End Sub
-    Private Sub OnHideProgressPanel(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnStopClick(ByVal sender As Object, ByVal e As EventArgs) Handles GetStopButton.Click
+        CancelRequested = True
+    End Sub
+    Private Sub OnLoadOnlyCheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ArchiveCheckBox.CheckedChanged
+        SelectionCombo.Enabled = ArchiveCheckBox.Checked
+    End Sub
+    Private Sub OnHideProgressPanel(ByVal sender As Object, ByVal e As EventArgs) Handles OkButton.Click
         SettingsPanel.Visible = False
     End Sub
 #End Region
-    Private Sub OnClearListClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnClearListClick(ByVal sender As Object, ByVal e As EventArgs) Handles BrowseButton.Click
         SecondPanel.Visible = False
 
         If ItemList.Items.Count < 1 Then
@@ -330,7 +336,7 @@ Partial Public Class MainForm
 
         ToolLabel.Text = StringTable.GetString75() & ItemList.Items.Count
     End Sub
-    Private Sub OnRemoveSelectedClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnRemoveSelectedClick(ByVal sender As Object, ByVal e As EventArgs) Handles ResetButton.Click
         SecondPanel.Visible = False
 
         Dim item As ListViewItem
@@ -359,7 +365,7 @@ Partial Public Class MainForm
         ToolLabel.Text = StringTable.GetString75() & ItemList.Items.Count
     End Sub
 
-    Private Sub OnListKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+    Private Sub OnListKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles ItemList.KeyDown
         Dim action As String
         action = e.KeyCode.ToString
         If action = StringTable.GetString107() Then
