@@ -428,6 +428,10 @@ Partial Public Class MainForm
 
 
 
+    Private Sub OnExitClick(ByVal sender As Object, ByVal e As EventArgs) Handles RootMenuItemFour.Click
+        Close()
+    End Sub
+
     Private Sub OnMinimizeClick(ByVal sender As Object, ByVal e As EventArgs)
         WindowState = FormWindowState.Minimized
     End Sub
@@ -486,6 +490,29 @@ Partial Public Class MainForm
     End Function
 
 #Region " Convert PPT to ODP "
+    Private Sub OnShowConvertPanelClick(ByVal sender As Object, ByVal e As EventArgs) Handles CloseButton.Click, RootMenuItemSix.Click
+        SecondPanel.Visible = True
+    End Sub
+    Private Sub OnConvertClick(ByVal sender As Object, ByVal e As EventArgs) Handles ThirdButton.Click
+        SecondPanel.Visible = False
+        ProcessItems()
+    End Sub
+    Private Sub OnHideConvertPanelClick(ByVal sender As Object, ByVal e As EventArgs) Handles FirstButton.Click
+        SecondPanel.Visible = False
+    End Sub
+    Private Sub OnTargetFolderClick(ByVal sender As Object, ByVal e As EventArgs) Handles SecondButton.Click
+        FolderChooser.SelectedPath = InputTextBox.Text
+        If FolderChooser.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            InputTextBox.Text = FolderChooser.SelectedPath
+        End If
+    End Sub
+    ''' <summary>
+    ''' Opens the target folder in the desktop shell's folder window.
+    ''' </summary>
+    Private Sub OnOpenTargetFolderClick(ByVal sender As Object, ByVal e As EventArgs) Handles HelpButton.Click
+        Process.Start(StringTable.GetString343(), """" & InputTextBox.Text & """")
+    End Sub
+
     Public Sub ProcessItems()
         On Error Resume Next
 

@@ -240,5 +240,6 @@ Namespace Global.App.Strings
         Public ReadOnly Property GetString340 As String = "[340]"
         Public ReadOnly Property GetString341 As String = "PowerPoint.Application"
         Public ReadOnly Property GetString342 As String = ".odp"
+        Public ReadOnly Property GetString343 As String = "explorer.exe"
     End Module
 End Namespace
