@@ -247,6 +247,7 @@ Partial Public Class MainForm
                             Loop
                             _foundFiles = Nothing
                         End If
+                    Catch ex As Exception
                     Finally
                         ' The index advances in Finally, so it moves past a folder even when
                         ' GetFiles throws.
@@ -269,15 +270,18 @@ Partial Public Class MainForm
                     If CancelRequested Then Exit Do
                 Loop While curIndex < numFolders
             Else
-                _foundFiles = CustomDirectory.GetFiles(HintLabel.Text, customà.Replace(StringTable.GetString97(), StringTable.GetString98()), nestedlevel)
+                Try
+                    _foundFiles = CustomDirectory.GetFiles(HintLabel.Text, customà.Replace(StringTable.GetString97(), StringTable.GetString98()), nestedlevel)
 
-                If _foundFiles.Length > 0 Then
-                    WorkerOne.RunWorkerAsync()
-                    Do While WorkerOne.IsBusy
-                        Application.DoEvents()
-                    Loop
-                    _foundFiles = Nothing
-                End If
+                    If _foundFiles.Length > 0 Then
+                        WorkerOne.RunWorkerAsync()
+                        Do While WorkerOne.IsBusy
+                            Application.DoEvents()
+                        Loop
+                        _foundFiles = Nothing
+                    End If
+                Catch ex As Exception
+                End Try
             End If
         Else
 
@@ -473,12 +477,15 @@ Partial Public Class MainForm
                     For Each tt As String In valuenames
                         MessageBox.Show(tt)
                     Next
+                    key_options.Close()
                 Else
                     MessageBox.Show(StringTable.GetString117())
                 End If
+                key_valuename.Close()
             Else
                 MessageBox.Show(StringTable.GetString117())
             End If
+            ky.Close()
         End If
 
 

@@ -1,6 +1,9 @@
 Imports App.Strings
 
 Public Class FileListTests
+    Private Declare Function mkdir Lib "libc" (ByVal path As Byte(), ByVal mode As Integer) As Integer
+    Private Declare Function rmdir Lib "libc" (ByVal path As Byte()) As Integer
+
     <Fact>
     Public Sub AddFilesListsEachAcceptedFileOnce()
         Using driver As New FormDriver()
@@ -38,9 +41,14 @@ Public Class FileListTests
     Public Sub AddFolderListsTheFolderAndAllItsSubfolders()
         Using driver As New FormDriver()
             driver.FolderToPick = driver.MakeFolder("a.ppt", "sub/b.pptx", "sub/c.txt", "sub/deeper/d.ppt")
+            ' A subfolder whose files cannot be listed: its name is not valid UTF-8.
+            Dim unreadable As Byte() = Text.Encoding.UTF8.GetBytes(driver.FolderToPick & "/sub/").Concat({CByte(&HFF), CByte(0)}).ToArray()
+            mkdir(unreadable, &O755)
             driver.Form.StopButton.PerformClick()
+            rmdir(unreadable)
             Assert.Equal({"a.ppt", "b.pptx", "d.ppt"}, driver.Listed())
             Assert.Equal(StringTable.GetString75() & 3, driver.Form.ToolLabel.Text)
+            Assert.Equal(0, driver.Form.FilterPanel.Width)
         End Using
     End Sub
 
