@@ -23,20 +23,20 @@ Partial Class MainForm
         Me.EighthMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.NinthMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.StatusLabel = New System.Windows.Forms.Label()
-        Me.WorkerOne = New System.ComponentModel.BackgroundWorker()
-        Me.WorkerTwo = New System.ComponentModel.BackgroundWorker()
-        Me.FirstPanel = New System.Windows.Forms.Panel()
+        Me.ScanWorker = New System.ComponentModel.BackgroundWorker()
+        Me.ConvertWorker = New System.ComponentModel.BackgroundWorker()
+        Me.MainPanel = New System.Windows.Forms.Panel()
         Me.LayoutTable = New System.Windows.Forms.TableLayoutPanel()
-        Me.CloseButton = New System.Windows.Forms.Button()
+        Me.FolderOptionButton = New System.Windows.Forms.Button()
         Me.MainMenuStrip = New System.Windows.Forms.MenuStrip()
-        Me.RootMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.RootMenuItemTwo = New System.Windows.Forms.ToolStripMenuItem()
-        Me.RootMenuItemThree = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FileMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AddFilesMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AddFolderMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuSeparatorOne = New System.Windows.Forms.ToolStripSeparator()
-        Me.RootMenuItemFour = New System.Windows.Forms.ToolStripMenuItem()
-        Me.RootMenuItemFive = New System.Windows.Forms.ToolStripMenuItem()
-        Me.RootMenuItemSix = New System.Windows.Forms.ToolStripMenuItem()
-        Me.RootMenuItemSeven = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ExitMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ConvertMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HelpMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RootMenuItemEight = New System.Windows.Forms.ToolStripMenuItem()
         Me.RootMenuItemNine = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuSeparatorTwo = New System.Windows.Forms.ToolStripSeparator()
@@ -45,14 +45,14 @@ Partial Class MainForm
         Me.HeaderPanel = New System.Windows.Forms.Panel()
         Me.FooterLabel = New System.Windows.Forms.Label()
         Me.ButtonLayoutTable = New System.Windows.Forms.TableLayoutPanel()
-        Me.GetSettingsButton = New System.Windows.Forms.Button()
-        Me.StartButton = New System.Windows.Forms.Button()
-        Me.StopButton = New System.Windows.Forms.Button()
-        Me.ResetButton = New System.Windows.Forms.Button()
-        Me.BrowseButton = New System.Windows.Forms.Button()
+        Me.SettingsButton = New System.Windows.Forms.Button()
+        Me.AddFilesButton = New System.Windows.Forms.Button()
+        Me.AddFolderButton = New System.Windows.Forms.Button()
+        Me.RemoveSelectedButton = New System.Windows.Forms.Button()
+        Me.ClearFileListButton = New System.Windows.Forms.Button()
         Me.ToolPanel = New System.Windows.Forms.Panel()
-        Me.ToolLabel = New System.Windows.Forms.Label()
-        Me.HelpButton = New System.Windows.Forms.Button()
+        Me.FilesLabel = New System.Windows.Forms.Label()
+        Me.OpenTargetButton = New System.Windows.Forms.Button()
         Me.ItemList = New System.Windows.Forms.ListView()
         Me.NameColumn = New System.Windows.Forms.ColumnHeader()
         Me.PathColumn = New System.Windows.Forms.ColumnHeader()
@@ -70,13 +70,13 @@ Partial Class MainForm
         Me.ProgressLabel = New System.Windows.Forms.Label()
         Me.DescriptionLabel = New System.Windows.Forms.Label()
         Me.ArrowLabel = New System.Windows.Forms.Label()
-        Me.GetMainPanel = New System.Windows.Forms.Panel()
-        Me.GetStopButton = New System.Windows.Forms.Button()
-        Me.SecondPanel = New System.Windows.Forms.Panel()
+        Me.StopPanel = New System.Windows.Forms.Panel()
+        Me.StopButton = New System.Windows.Forms.Button()
+        Me.ConvertPanel = New System.Windows.Forms.Panel()
         Me.DetailPanel = New System.Windows.Forms.Panel()
         Me.DetailTitleLabel = New System.Windows.Forms.Label()
-        Me.DetailTextBox = New System.Windows.Forms.TextBox()
-        Me.InputLabel = New System.Windows.Forms.Label()
+        Me.SuffixTextBox = New System.Windows.Forms.TextBox()
+        Me.SuffixLabel = New System.Windows.Forms.Label()
         Me.ThirdPanel = New System.Windows.Forms.Panel()
         Me.FourthPanel = New System.Windows.Forms.Panel()
         Me.FifthPanel = New System.Windows.Forms.Panel()
@@ -85,42 +85,42 @@ Partial Class MainForm
         Me.EighthPanel = New System.Windows.Forms.Panel()
         Me.CaptionLabel = New System.Windows.Forms.Label()
         Me.NinthPanel = New System.Windows.Forms.Panel()
-        Me.FirstCheckBox = New System.Windows.Forms.CheckBox()
-        Me.SecondCheckBox = New System.Windows.Forms.CheckBox()
-        Me.FirstButton = New System.Windows.Forms.Button()
-        Me.SecondButton = New System.Windows.Forms.Button()
-        Me.ThirdButton = New System.Windows.Forms.Button()
-        Me.InputTextBox = New System.Windows.Forms.TextBox()
-        Me.ThirdCheckBox = New System.Windows.Forms.CheckBox()
+        Me.OverwriteCheckBox = New System.Windows.Forms.CheckBox()
+        Me.SameFolderCheckBox = New System.Windows.Forms.CheckBox()
+        Me.CancelConvertButton = New System.Windows.Forms.Button()
+        Me.TargetFolderButton = New System.Windows.Forms.Button()
+        Me.ConvertButton = New System.Windows.Forms.Button()
+        Me.TargetFolderTextBox = New System.Windows.Forms.TextBox()
+        Me.TargetFolderCheckBox = New System.Windows.Forms.CheckBox()
         Me.SettingsPanel = New System.Windows.Forms.Panel()
-        Me.EnableCheckBox = New System.Windows.Forms.CheckBox()
+        Me.AllFilesCheckBox = New System.Windows.Forms.CheckBox()
         Me.VisibleCheckBox = New System.Windows.Forms.CheckBox()
         Me.OptionsGroup = New System.Windows.Forms.GroupBox()
-        Me.SelectionCombo = New System.Windows.Forms.ComboBox()
-        Me.ArchiveCheckBox = New System.Windows.Forms.CheckBox()
-        Me.ApplyButton = New System.Windows.Forms.Button()
-        Me.OptionRadioA = New System.Windows.Forms.RadioButton()
-        Me.OptionRadioB = New System.Windows.Forms.RadioButton()
+        Me.LoadOnlyComboBox = New System.Windows.Forms.ComboBox()
+        Me.LoadOnlyCheckBox = New System.Windows.Forms.CheckBox()
+        Me.ChangeFolderButton = New System.Windows.Forms.Button()
+        Me.NativeDirectoryRadioButton = New System.Windows.Forms.RadioButton()
+        Me.AllDirectoriesRadioButton = New System.Windows.Forms.RadioButton()
         Me.OptionPanel = New System.Windows.Forms.Panel()
-        Me.HintLabel = New System.Windows.Forms.Label()
+        Me.SelectedDirectoryLabel = New System.Windows.Forms.Label()
         Me.SummaryLabel = New System.Windows.Forms.Label()
-        Me.NotifyCheckBox = New System.Windows.Forms.CheckBox()
+        Me.PresentationFilesCheckBox = New System.Windows.Forms.CheckBox()
         Me.FooterPanel = New System.Windows.Forms.Panel()
         Me.BottomBorderPanel = New System.Windows.Forms.Panel()
         Me.LeftBorderPanel = New System.Windows.Forms.Panel()
         Me.TopPanel = New System.Windows.Forms.Panel()
         Me.TopBorderPanel = New System.Windows.Forms.Panel()
         Me.MiddlePanel = New System.Windows.Forms.Panel()
-        Me.OkButton = New System.Windows.Forms.Button()
-        Me.CancelButton = New System.Windows.Forms.Button()
+        Me.CancelLoadButton = New System.Windows.Forms.Button()
+        Me.LoadFilesButton = New System.Windows.Forms.Button()
         Me.SidePanel = New System.Windows.Forms.Panel()
         Me.ErrorLabel = New System.Windows.Forms.Label()
-        Me.GetOtpPanel = New System.Windows.Forms.Panel()
-        Me.GetStatusLabel = New System.Windows.Forms.Label()
-        Me.GetDetailLabel = New System.Windows.Forms.Label()
+        Me.OtpPanel = New System.Windows.Forms.Panel()
+        Me.OtpStatusLabel = New System.Windows.Forms.Label()
+        Me.DetailLabel = New System.Windows.Forms.Label()
         Me.ItemContextMenu.SuspendLayout()
         Me.SecondContextMenu.SuspendLayout()
-        Me.FirstPanel.SuspendLayout()
+        Me.MainPanel.SuspendLayout()
         Me.LayoutTable.SuspendLayout()
         Me.MainMenuStrip.SuspendLayout()
         Me.LayoutTableTwo.SuspendLayout()
@@ -132,11 +132,11 @@ Partial Class MainForm
         Me.ContentLayoutTable.SuspendLayout()
         Me.CategoryPanel.SuspendLayout()
         Me.FilterPanel.SuspendLayout()
-        Me.GetMainPanel.SuspendLayout()
-        Me.SecondPanel.SuspendLayout()
+        Me.StopPanel.SuspendLayout()
+        Me.ConvertPanel.SuspendLayout()
         Me.SettingsPanel.SuspendLayout()
         Me.OptionsGroup.SuspendLayout()
-        Me.GetOtpPanel.SuspendLayout()
+        Me.OtpPanel.SuspendLayout()
         Me.SuspendLayout()
         '
         'OpenFileChooser
@@ -234,27 +234,27 @@ Partial Class MainForm
         Me.StatusLabel.Text = StringTable.GetString199()
         Me.StatusLabel.Visible = False
         '
-        'WorkerOne
+        'ScanWorker
         '
         '
-        'WorkerTwo
+        'ConvertWorker
         '
         '
-        'FirstPanel
+        'MainPanel
         '
-        Me.FirstPanel.Controls.Add(Me.LayoutTable)
-        Me.FirstPanel.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.FirstPanel.Location = New System.Drawing.Point(1, 1)
-        Me.FirstPanel.Name = StringTable.GetString200()
-        Me.FirstPanel.Size = New System.Drawing.Size(814, 606)
-        Me.FirstPanel.TabIndex = 116
+        Me.MainPanel.Controls.Add(Me.LayoutTable)
+        Me.MainPanel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.MainPanel.Location = New System.Drawing.Point(1, 1)
+        Me.MainPanel.Name = StringTable.GetString200()
+        Me.MainPanel.Size = New System.Drawing.Size(814, 606)
+        Me.MainPanel.TabIndex = 116
         '
         'LayoutTable
         '
         Me.LayoutTable.CellBorderStyle = System.Windows.Forms.TableLayoutPanelCellBorderStyle.[Single]
         Me.LayoutTable.ColumnCount = 1
         Me.LayoutTable.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
-        Me.LayoutTable.Controls.Add(Me.CloseButton, 0, 3)
+        Me.LayoutTable.Controls.Add(Me.FolderOptionButton, 0, 3)
         Me.LayoutTable.Controls.Add(Me.MainMenuStrip, 0, 0)
         Me.LayoutTable.Controls.Add(Me.LayoutTableTwo, 0, 1)
         Me.LayoutTable.Controls.Add(Me.MainStatusStrip, 0, 4)
@@ -271,29 +271,29 @@ Partial Class MainForm
         Me.LayoutTable.Size = New System.Drawing.Size(814, 606)
         Me.LayoutTable.TabIndex = 115
         '
-        'CloseButton
+        'FolderOptionButton
         '
-        Me.CloseButton.BackColor = System.Drawing.Color.IndianRed
-        Me.CloseButton.Dock = System.Windows.Forms.DockStyle.Right
-        Me.CloseButton.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Azure
-        Me.CloseButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.CloseButton.Font = New System.Drawing.Font(StringTable.GetString202(), 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CloseButton.ForeColor = System.Drawing.Color.GhostWhite
-        Me.CloseButton.Image = CType(resources.GetObject(StringTable.GetString203()), System.Drawing.Image)
-        Me.CloseButton.Location = New System.Drawing.Point(543, 533)
-        Me.CloseButton.Name = StringTable.GetString204()
-        Me.CloseButton.Size = New System.Drawing.Size(267, 48)
-        Me.CloseButton.TabIndex = 40
-        Me.CloseButton.Text = StringTable.GetString205()
-        Me.CloseButton.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
-        Me.CloseButton.UseMnemonic = False
-        Me.CloseButton.UseVisualStyleBackColor = False
+        Me.FolderOptionButton.BackColor = System.Drawing.Color.IndianRed
+        Me.FolderOptionButton.Dock = System.Windows.Forms.DockStyle.Right
+        Me.FolderOptionButton.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Azure
+        Me.FolderOptionButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.FolderOptionButton.Font = New System.Drawing.Font(StringTable.GetString202(), 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FolderOptionButton.ForeColor = System.Drawing.Color.GhostWhite
+        Me.FolderOptionButton.Image = CType(resources.GetObject(StringTable.GetString203()), System.Drawing.Image)
+        Me.FolderOptionButton.Location = New System.Drawing.Point(543, 533)
+        Me.FolderOptionButton.Name = StringTable.GetString204()
+        Me.FolderOptionButton.Size = New System.Drawing.Size(267, 48)
+        Me.FolderOptionButton.TabIndex = 40
+        Me.FolderOptionButton.Text = StringTable.GetString205()
+        Me.FolderOptionButton.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
+        Me.FolderOptionButton.UseMnemonic = False
+        Me.FolderOptionButton.UseVisualStyleBackColor = False
         '
         'MainMenuStrip
         '
         Me.MainMenuStrip.BackColor = System.Drawing.Color.WhiteSmoke
         Me.MainMenuStrip.Font = New System.Drawing.Font(StringTable.GetString181(), 9.0!)
-        Me.MainMenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RootMenuItem, Me.RootMenuItemFive, Me.RootMenuItemSeven})
+        Me.MainMenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileMenuItem, Me.ToolsMenuItem, Me.HelpMenuItem})
         Me.MainMenuStrip.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.HorizontalStackWithOverflow
         Me.MainMenuStrip.Location = New System.Drawing.Point(1, 1)
         Me.MainMenuStrip.Name = StringTable.GetString206()
@@ -301,55 +301,55 @@ Partial Class MainForm
         Me.MainMenuStrip.TabIndex = 5
         Me.MainMenuStrip.Text = StringTable.GetString207()
         '
-        'RootMenuItem
+        'FileMenuItem
         '
-        Me.RootMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RootMenuItemTwo, Me.RootMenuItemThree, Me.MenuSeparatorOne, Me.RootMenuItemFour})
-        Me.RootMenuItem.Name = StringTable.GetString208()
-        Me.RootMenuItem.Size = New System.Drawing.Size(37, 18)
-        Me.RootMenuItem.Text = StringTable.GetString209()
+        Me.FileMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AddFilesMenuItem, Me.AddFolderMenuItem, Me.MenuSeparatorOne, Me.ExitMenuItem})
+        Me.FileMenuItem.Name = StringTable.GetString208()
+        Me.FileMenuItem.Size = New System.Drawing.Size(37, 18)
+        Me.FileMenuItem.Text = StringTable.GetString209()
         '
-        'RootMenuItemTwo
+        'AddFilesMenuItem
         '
-        Me.RootMenuItemTwo.Name = StringTable.GetString210()
-        Me.RootMenuItemTwo.Size = New System.Drawing.Size(187, 22)
-        Me.RootMenuItemTwo.Text = StringTable.GetString211()
+        Me.AddFilesMenuItem.Name = StringTable.GetString210()
+        Me.AddFilesMenuItem.Size = New System.Drawing.Size(187, 22)
+        Me.AddFilesMenuItem.Text = StringTable.GetString211()
         '
-        'RootMenuItemThree
+        'AddFolderMenuItem
         '
-        Me.RootMenuItemThree.Name = StringTable.GetString212()
-        Me.RootMenuItemThree.Size = New System.Drawing.Size(187, 22)
-        Me.RootMenuItemThree.Text = StringTable.GetString213()
+        Me.AddFolderMenuItem.Name = StringTable.GetString212()
+        Me.AddFolderMenuItem.Size = New System.Drawing.Size(187, 22)
+        Me.AddFolderMenuItem.Text = StringTable.GetString213()
         '
         'MenuSeparatorOne
         '
         Me.MenuSeparatorOne.Name = StringTable.GetString214()
         Me.MenuSeparatorOne.Size = New System.Drawing.Size(184, 6)
         '
-        'RootMenuItemFour
+        'ExitMenuItem
         '
-        Me.RootMenuItemFour.Name = StringTable.GetString215()
-        Me.RootMenuItemFour.Size = New System.Drawing.Size(187, 22)
-        Me.RootMenuItemFour.Text = StringTable.GetString216()
+        Me.ExitMenuItem.Name = StringTable.GetString215()
+        Me.ExitMenuItem.Size = New System.Drawing.Size(187, 22)
+        Me.ExitMenuItem.Text = StringTable.GetString216()
         '
-        'RootMenuItemFive
+        'ToolsMenuItem
         '
-        Me.RootMenuItemFive.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RootMenuItemSix})
-        Me.RootMenuItemFive.Name = StringTable.GetString217()
-        Me.RootMenuItemFive.Size = New System.Drawing.Size(46, 18)
-        Me.RootMenuItemFive.Text = StringTable.GetString218()
+        Me.ToolsMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ConvertMenuItem})
+        Me.ToolsMenuItem.Name = StringTable.GetString217()
+        Me.ToolsMenuItem.Size = New System.Drawing.Size(46, 18)
+        Me.ToolsMenuItem.Text = StringTable.GetString218()
         '
-        'RootMenuItemSix
+        'ConvertMenuItem
         '
-        Me.RootMenuItemSix.Name = StringTable.GetString219()
-        Me.RootMenuItemSix.Size = New System.Drawing.Size(161, 22)
-        Me.RootMenuItemSix.Text = StringTable.GetString205()
+        Me.ConvertMenuItem.Name = StringTable.GetString219()
+        Me.ConvertMenuItem.Size = New System.Drawing.Size(161, 22)
+        Me.ConvertMenuItem.Text = StringTable.GetString205()
         '
-        'RootMenuItemSeven
+        'HelpMenuItem
         '
-        Me.RootMenuItemSeven.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RootMenuItemEight, Me.RootMenuItemNine, Me.MenuSeparatorTwo, Me.RootMenuItemTen})
-        Me.RootMenuItemSeven.Name = StringTable.GetString220()
-        Me.RootMenuItemSeven.Size = New System.Drawing.Size(44, 18)
-        Me.RootMenuItemSeven.Text = StringTable.GetString221()
+        Me.HelpMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RootMenuItemEight, Me.RootMenuItemNine, Me.MenuSeparatorTwo, Me.RootMenuItemTen})
+        Me.HelpMenuItem.Name = StringTable.GetString220()
+        Me.HelpMenuItem.Size = New System.Drawing.Size(44, 18)
+        Me.HelpMenuItem.Text = StringTable.GetString221()
         '
         'RootMenuItemEight
         '
@@ -422,13 +422,13 @@ Partial Class MainForm
         Me.ButtonLayoutTable.CellBorderStyle = System.Windows.Forms.TableLayoutPanelCellBorderStyle.OutsetDouble
         Me.ButtonLayoutTable.ColumnCount = 1
         Me.ButtonLayoutTable.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
-        Me.ButtonLayoutTable.Controls.Add(Me.GetSettingsButton, 0, 5)
-        Me.ButtonLayoutTable.Controls.Add(Me.StartButton, 0, 0)
-        Me.ButtonLayoutTable.Controls.Add(Me.StopButton, 0, 1)
-        Me.ButtonLayoutTable.Controls.Add(Me.ResetButton, 0, 2)
-        Me.ButtonLayoutTable.Controls.Add(Me.BrowseButton, 0, 3)
+        Me.ButtonLayoutTable.Controls.Add(Me.SettingsButton, 0, 5)
+        Me.ButtonLayoutTable.Controls.Add(Me.AddFilesButton, 0, 0)
+        Me.ButtonLayoutTable.Controls.Add(Me.AddFolderButton, 0, 1)
+        Me.ButtonLayoutTable.Controls.Add(Me.RemoveSelectedButton, 0, 2)
+        Me.ButtonLayoutTable.Controls.Add(Me.ClearFileListButton, 0, 3)
         Me.ButtonLayoutTable.Controls.Add(Me.ToolPanel, 0, 6)
-        Me.ButtonLayoutTable.Controls.Add(Me.HelpButton, 0, 4)
+        Me.ButtonLayoutTable.Controls.Add(Me.OpenTargetButton, 0, 4)
         Me.ButtonLayoutTable.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ButtonLayoutTable.Location = New System.Drawing.Point(553, 42)
         Me.ButtonLayoutTable.Name = StringTable.GetString230()
@@ -443,98 +443,98 @@ Partial Class MainForm
         Me.ButtonLayoutTable.Size = New System.Drawing.Size(249, 402)
         Me.ButtonLayoutTable.TabIndex = 72
         '
-        'GetSettingsButton
+        'SettingsButton
         '
-        Me.GetSettingsButton.BackColor = System.Drawing.Color.Transparent
-        Me.GetSettingsButton.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.GetSettingsButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.GetSettingsButton.Font = New System.Drawing.Font(StringTable.GetString202(), 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetSettingsButton.ForeColor = System.Drawing.Color.IndianRed
-        Me.GetSettingsButton.Image = CType(resources.GetObject(StringTable.GetString231()), System.Drawing.Image)
-        Me.GetSettingsButton.Location = New System.Drawing.Point(6, 371)
-        Me.GetSettingsButton.Name = StringTable.GetString232()
-        Me.GetSettingsButton.Size = New System.Drawing.Size(237, 1)
-        Me.GetSettingsButton.TabIndex = 45
-        Me.GetSettingsButton.Text = StringTable.GetString233()
-        Me.GetSettingsButton.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
-        Me.GetSettingsButton.UseVisualStyleBackColor = False
+        Me.SettingsButton.BackColor = System.Drawing.Color.Transparent
+        Me.SettingsButton.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.SettingsButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.SettingsButton.Font = New System.Drawing.Font(StringTable.GetString202(), 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SettingsButton.ForeColor = System.Drawing.Color.IndianRed
+        Me.SettingsButton.Image = CType(resources.GetObject(StringTable.GetString231()), System.Drawing.Image)
+        Me.SettingsButton.Location = New System.Drawing.Point(6, 371)
+        Me.SettingsButton.Name = StringTable.GetString232()
+        Me.SettingsButton.Size = New System.Drawing.Size(237, 1)
+        Me.SettingsButton.TabIndex = 45
+        Me.SettingsButton.Text = StringTable.GetString233()
+        Me.SettingsButton.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
+        Me.SettingsButton.UseVisualStyleBackColor = False
         '
-        'StartButton
+        'AddFilesButton
         '
-        Me.StartButton.BackColor = System.Drawing.Color.Transparent
-        Me.StartButton.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.StartButton.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Azure
-        Me.StartButton.FlatAppearance.MouseOverBackColor = System.Drawing.Color.White
-        Me.StartButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.StartButton.Font = New System.Drawing.Font(StringTable.GetString202(), 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.StartButton.ForeColor = System.Drawing.Color.IndianRed
-        Me.StartButton.Image = CType(resources.GetObject(StringTable.GetString234()), System.Drawing.Image)
-        Me.StartButton.Location = New System.Drawing.Point(6, 6)
-        Me.StartButton.Name = StringTable.GetString235()
-        Me.StartButton.Size = New System.Drawing.Size(237, 64)
-        Me.StartButton.TabIndex = 35
-        Me.StartButton.Text = StringTable.GetString236()
-        Me.StartButton.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
-        Me.StartButton.UseVisualStyleBackColor = False
+        Me.AddFilesButton.BackColor = System.Drawing.Color.Transparent
+        Me.AddFilesButton.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.AddFilesButton.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Azure
+        Me.AddFilesButton.FlatAppearance.MouseOverBackColor = System.Drawing.Color.White
+        Me.AddFilesButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.AddFilesButton.Font = New System.Drawing.Font(StringTable.GetString202(), 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.AddFilesButton.ForeColor = System.Drawing.Color.IndianRed
+        Me.AddFilesButton.Image = CType(resources.GetObject(StringTable.GetString234()), System.Drawing.Image)
+        Me.AddFilesButton.Location = New System.Drawing.Point(6, 6)
+        Me.AddFilesButton.Name = StringTable.GetString235()
+        Me.AddFilesButton.Size = New System.Drawing.Size(237, 64)
+        Me.AddFilesButton.TabIndex = 35
+        Me.AddFilesButton.Text = StringTable.GetString236()
+        Me.AddFilesButton.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
+        Me.AddFilesButton.UseVisualStyleBackColor = False
         '
-        'StopButton
+        'AddFolderButton
         '
-        Me.StopButton.BackColor = System.Drawing.Color.Transparent
-        Me.StopButton.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.StopButton.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Azure
-        Me.StopButton.FlatAppearance.MouseOverBackColor = System.Drawing.Color.White
-        Me.StopButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.StopButton.Font = New System.Drawing.Font(StringTable.GetString202(), 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.StopButton.ForeColor = System.Drawing.Color.IndianRed
-        Me.StopButton.Image = CType(resources.GetObject(StringTable.GetString237()), System.Drawing.Image)
-        Me.StopButton.Location = New System.Drawing.Point(6, 79)
-        Me.StopButton.Name = StringTable.GetString238()
-        Me.StopButton.Size = New System.Drawing.Size(237, 64)
-        Me.StopButton.TabIndex = 36
-        Me.StopButton.Text = StringTable.GetString239()
-        Me.StopButton.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
-        Me.StopButton.UseVisualStyleBackColor = False
+        Me.AddFolderButton.BackColor = System.Drawing.Color.Transparent
+        Me.AddFolderButton.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.AddFolderButton.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Azure
+        Me.AddFolderButton.FlatAppearance.MouseOverBackColor = System.Drawing.Color.White
+        Me.AddFolderButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.AddFolderButton.Font = New System.Drawing.Font(StringTable.GetString202(), 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.AddFolderButton.ForeColor = System.Drawing.Color.IndianRed
+        Me.AddFolderButton.Image = CType(resources.GetObject(StringTable.GetString237()), System.Drawing.Image)
+        Me.AddFolderButton.Location = New System.Drawing.Point(6, 79)
+        Me.AddFolderButton.Name = StringTable.GetString238()
+        Me.AddFolderButton.Size = New System.Drawing.Size(237, 64)
+        Me.AddFolderButton.TabIndex = 36
+        Me.AddFolderButton.Text = StringTable.GetString239()
+        Me.AddFolderButton.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
+        Me.AddFolderButton.UseVisualStyleBackColor = False
         '
-        'ResetButton
+        'RemoveSelectedButton
         '
-        Me.ResetButton.BackColor = System.Drawing.Color.Transparent
-        Me.ResetButton.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.ResetButton.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Azure
-        Me.ResetButton.FlatAppearance.MouseOverBackColor = System.Drawing.Color.White
-        Me.ResetButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.ResetButton.Font = New System.Drawing.Font(StringTable.GetString202(), 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ResetButton.ForeColor = System.Drawing.Color.IndianRed
-        Me.ResetButton.Image = CType(resources.GetObject(StringTable.GetString240()), System.Drawing.Image)
-        Me.ResetButton.Location = New System.Drawing.Point(6, 152)
-        Me.ResetButton.Name = StringTable.GetString241()
-        Me.ResetButton.Size = New System.Drawing.Size(237, 64)
-        Me.ResetButton.TabIndex = 37
-        Me.ResetButton.Text = StringTable.GetString242()
-        Me.ResetButton.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
-        Me.ResetButton.UseVisualStyleBackColor = False
+        Me.RemoveSelectedButton.BackColor = System.Drawing.Color.Transparent
+        Me.RemoveSelectedButton.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.RemoveSelectedButton.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Azure
+        Me.RemoveSelectedButton.FlatAppearance.MouseOverBackColor = System.Drawing.Color.White
+        Me.RemoveSelectedButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.RemoveSelectedButton.Font = New System.Drawing.Font(StringTable.GetString202(), 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RemoveSelectedButton.ForeColor = System.Drawing.Color.IndianRed
+        Me.RemoveSelectedButton.Image = CType(resources.GetObject(StringTable.GetString240()), System.Drawing.Image)
+        Me.RemoveSelectedButton.Location = New System.Drawing.Point(6, 152)
+        Me.RemoveSelectedButton.Name = StringTable.GetString241()
+        Me.RemoveSelectedButton.Size = New System.Drawing.Size(237, 64)
+        Me.RemoveSelectedButton.TabIndex = 37
+        Me.RemoveSelectedButton.Text = StringTable.GetString242()
+        Me.RemoveSelectedButton.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
+        Me.RemoveSelectedButton.UseVisualStyleBackColor = False
         '
-        'BrowseButton
+        'ClearFileListButton
         '
-        Me.BrowseButton.BackColor = System.Drawing.Color.Transparent
-        Me.BrowseButton.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.BrowseButton.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Azure
-        Me.BrowseButton.FlatAppearance.MouseOverBackColor = System.Drawing.Color.White
-        Me.BrowseButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.BrowseButton.Font = New System.Drawing.Font(StringTable.GetString202(), 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BrowseButton.ForeColor = System.Drawing.Color.IndianRed
-        Me.BrowseButton.Image = CType(resources.GetObject(StringTable.GetString243()), System.Drawing.Image)
-        Me.BrowseButton.Location = New System.Drawing.Point(6, 225)
-        Me.BrowseButton.Name = StringTable.GetString244()
-        Me.BrowseButton.Size = New System.Drawing.Size(237, 64)
-        Me.BrowseButton.TabIndex = 38
-        Me.BrowseButton.Text = StringTable.GetString245()
-        Me.BrowseButton.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
-        Me.BrowseButton.UseVisualStyleBackColor = False
+        Me.ClearFileListButton.BackColor = System.Drawing.Color.Transparent
+        Me.ClearFileListButton.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.ClearFileListButton.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Azure
+        Me.ClearFileListButton.FlatAppearance.MouseOverBackColor = System.Drawing.Color.White
+        Me.ClearFileListButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.ClearFileListButton.Font = New System.Drawing.Font(StringTable.GetString202(), 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ClearFileListButton.ForeColor = System.Drawing.Color.IndianRed
+        Me.ClearFileListButton.Image = CType(resources.GetObject(StringTable.GetString243()), System.Drawing.Image)
+        Me.ClearFileListButton.Location = New System.Drawing.Point(6, 225)
+        Me.ClearFileListButton.Name = StringTable.GetString244()
+        Me.ClearFileListButton.Size = New System.Drawing.Size(237, 64)
+        Me.ClearFileListButton.TabIndex = 38
+        Me.ClearFileListButton.Text = StringTable.GetString245()
+        Me.ClearFileListButton.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
+        Me.ClearFileListButton.UseVisualStyleBackColor = False
         '
         'ToolPanel
         '
         Me.ToolPanel.BackColor = System.Drawing.Color.WhiteSmoke
-        Me.ToolPanel.Controls.Add(Me.ToolLabel)
+        Me.ToolPanel.Controls.Add(Me.FilesLabel)
         Me.ToolPanel.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ToolPanel.Location = New System.Drawing.Point(5, 373)
         Me.ToolPanel.Margin = New System.Windows.Forms.Padding(2)
@@ -542,35 +542,35 @@ Partial Class MainForm
         Me.ToolPanel.Size = New System.Drawing.Size(239, 24)
         Me.ToolPanel.TabIndex = 41
         '
-        'ToolLabel
+        'FilesLabel
         '
-        Me.ToolLabel.BackColor = System.Drawing.Color.Transparent
-        Me.ToolLabel.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.ToolLabel.Font = New System.Drawing.Font(StringTable.GetString202(), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ToolLabel.ForeColor = System.Drawing.Color.IndianRed
-        Me.ToolLabel.Location = New System.Drawing.Point(0, 0)
-        Me.ToolLabel.Name = StringTable.GetString247()
-        Me.ToolLabel.Size = New System.Drawing.Size(239, 24)
-        Me.ToolLabel.TabIndex = 36
-        Me.ToolLabel.Text = StringTable.GetString75()
-        Me.ToolLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.FilesLabel.BackColor = System.Drawing.Color.Transparent
+        Me.FilesLabel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.FilesLabel.Font = New System.Drawing.Font(StringTable.GetString202(), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilesLabel.ForeColor = System.Drawing.Color.IndianRed
+        Me.FilesLabel.Location = New System.Drawing.Point(0, 0)
+        Me.FilesLabel.Name = StringTable.GetString247()
+        Me.FilesLabel.Size = New System.Drawing.Size(239, 24)
+        Me.FilesLabel.TabIndex = 36
+        Me.FilesLabel.Text = StringTable.GetString75()
+        Me.FilesLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'HelpButton
+        'OpenTargetButton
         '
-        Me.HelpButton.BackColor = System.Drawing.Color.Transparent
-        Me.HelpButton.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.HelpButton.Enabled = False
-        Me.HelpButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.HelpButton.Font = New System.Drawing.Font(StringTable.GetString202(), 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HelpButton.ForeColor = System.Drawing.Color.IndianRed
-        Me.HelpButton.Image = ImageResources.HelpIcon
-        Me.HelpButton.Location = New System.Drawing.Point(6, 298)
-        Me.HelpButton.Name = StringTable.GetString248()
-        Me.HelpButton.Size = New System.Drawing.Size(237, 64)
-        Me.HelpButton.TabIndex = 42
-        Me.HelpButton.Text = StringTable.GetString249()
-        Me.HelpButton.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
-        Me.HelpButton.UseVisualStyleBackColor = False
+        Me.OpenTargetButton.BackColor = System.Drawing.Color.Transparent
+        Me.OpenTargetButton.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.OpenTargetButton.Enabled = False
+        Me.OpenTargetButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.OpenTargetButton.Font = New System.Drawing.Font(StringTable.GetString202(), 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.OpenTargetButton.ForeColor = System.Drawing.Color.IndianRed
+        Me.OpenTargetButton.Image = ImageResources.HelpIcon
+        Me.OpenTargetButton.Location = New System.Drawing.Point(6, 298)
+        Me.OpenTargetButton.Name = StringTable.GetString248()
+        Me.OpenTargetButton.Size = New System.Drawing.Size(237, 64)
+        Me.OpenTargetButton.TabIndex = 42
+        Me.OpenTargetButton.Text = StringTable.GetString249()
+        Me.OpenTargetButton.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
+        Me.OpenTargetButton.UseVisualStyleBackColor = False
         '
         'ItemList
         '
@@ -650,7 +650,7 @@ Partial Class MainForm
         Me.ContentLayoutTable.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
         Me.ContentLayoutTable.Controls.Add(Me.CategoryPanel, 2, 0)
         Me.ContentLayoutTable.Controls.Add(Me.FilterPanel, 0, 0)
-        Me.ContentLayoutTable.Controls.Add(Me.GetMainPanel, 1, 0)
+        Me.ContentLayoutTable.Controls.Add(Me.StopPanel, 1, 0)
         Me.ContentLayoutTable.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ContentLayoutTable.Location = New System.Drawing.Point(0, 0)
         Me.ContentLayoutTable.Name = StringTable.GetString17()
@@ -738,57 +738,57 @@ Partial Class MainForm
         Me.ArrowLabel.Size = New System.Drawing.Size(40, 50)
         Me.ArrowLabel.TabIndex = 74
         '
-        'GetMainPanel
+        'StopPanel
         '
-        Me.GetMainPanel.Controls.Add(Me.GetStopButton)
-        Me.GetMainPanel.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.GetMainPanel.Location = New System.Drawing.Point(1, 0)
-        Me.GetMainPanel.Margin = New System.Windows.Forms.Padding(0)
-        Me.GetMainPanel.Name = StringTable.GetString4()
-        Me.GetMainPanel.Size = New System.Drawing.Size(1, 50)
-        Me.GetMainPanel.TabIndex = 44
+        Me.StopPanel.Controls.Add(Me.StopButton)
+        Me.StopPanel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.StopPanel.Location = New System.Drawing.Point(1, 0)
+        Me.StopPanel.Margin = New System.Windows.Forms.Padding(0)
+        Me.StopPanel.Name = StringTable.GetString4()
+        Me.StopPanel.Size = New System.Drawing.Size(1, 50)
+        Me.StopPanel.TabIndex = 44
         '
-        'GetStopButton
+        'StopButton
         '
-        Me.GetStopButton.BackColor = System.Drawing.Color.IndianRed
-        Me.GetStopButton.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.GetStopButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.GetStopButton.Font = New System.Drawing.Font(StringTable.GetString5(), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetStopButton.ForeColor = System.Drawing.Color.WhiteSmoke
-        Me.GetStopButton.Location = New System.Drawing.Point(0, 0)
-        Me.GetStopButton.Name = StringTable.GetString268()
-        Me.GetStopButton.Size = New System.Drawing.Size(1, 50)
-        Me.GetStopButton.TabIndex = 15
-        Me.GetStopButton.Text = StringTable.GetString269()
-        Me.GetStopButton.UseVisualStyleBackColor = False
+        Me.StopButton.BackColor = System.Drawing.Color.IndianRed
+        Me.StopButton.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.StopButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.StopButton.Font = New System.Drawing.Font(StringTable.GetString5(), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StopButton.ForeColor = System.Drawing.Color.WhiteSmoke
+        Me.StopButton.Location = New System.Drawing.Point(0, 0)
+        Me.StopButton.Name = StringTable.GetString268()
+        Me.StopButton.Size = New System.Drawing.Size(1, 50)
+        Me.StopButton.TabIndex = 15
+        Me.StopButton.Text = StringTable.GetString269()
+        Me.StopButton.UseVisualStyleBackColor = False
         '
-        'SecondPanel
+        'ConvertPanel
         '
-        Me.SecondPanel.BackColor = System.Drawing.Color.WhiteSmoke
-        Me.SecondPanel.Controls.Add(Me.DetailPanel)
-        Me.SecondPanel.Controls.Add(Me.DetailTitleLabel)
-        Me.SecondPanel.Controls.Add(Me.DetailTextBox)
-        Me.SecondPanel.Controls.Add(Me.InputLabel)
-        Me.SecondPanel.Controls.Add(Me.ThirdPanel)
-        Me.SecondPanel.Controls.Add(Me.FourthPanel)
-        Me.SecondPanel.Controls.Add(Me.FifthPanel)
-        Me.SecondPanel.Controls.Add(Me.SixthPanel)
-        Me.SecondPanel.Controls.Add(Me.SeventhPanel)
-        Me.SecondPanel.Controls.Add(Me.EighthPanel)
-        Me.SecondPanel.Controls.Add(Me.CaptionLabel)
-        Me.SecondPanel.Controls.Add(Me.NinthPanel)
-        Me.SecondPanel.Controls.Add(Me.FirstCheckBox)
-        Me.SecondPanel.Controls.Add(Me.SecondCheckBox)
-        Me.SecondPanel.Controls.Add(Me.FirstButton)
-        Me.SecondPanel.Controls.Add(Me.SecondButton)
-        Me.SecondPanel.Controls.Add(Me.ThirdButton)
-        Me.SecondPanel.Controls.Add(Me.InputTextBox)
-        Me.SecondPanel.Controls.Add(Me.ThirdCheckBox)
-        Me.SecondPanel.Location = New System.Drawing.Point(113, 159)
-        Me.SecondPanel.Name = StringTable.GetString270()
-        Me.SecondPanel.Size = New System.Drawing.Size(377, 240)
-        Me.SecondPanel.TabIndex = 117
-        Me.SecondPanel.Visible = False
+        Me.ConvertPanel.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.ConvertPanel.Controls.Add(Me.DetailPanel)
+        Me.ConvertPanel.Controls.Add(Me.DetailTitleLabel)
+        Me.ConvertPanel.Controls.Add(Me.SuffixTextBox)
+        Me.ConvertPanel.Controls.Add(Me.SuffixLabel)
+        Me.ConvertPanel.Controls.Add(Me.ThirdPanel)
+        Me.ConvertPanel.Controls.Add(Me.FourthPanel)
+        Me.ConvertPanel.Controls.Add(Me.FifthPanel)
+        Me.ConvertPanel.Controls.Add(Me.SixthPanel)
+        Me.ConvertPanel.Controls.Add(Me.SeventhPanel)
+        Me.ConvertPanel.Controls.Add(Me.EighthPanel)
+        Me.ConvertPanel.Controls.Add(Me.CaptionLabel)
+        Me.ConvertPanel.Controls.Add(Me.NinthPanel)
+        Me.ConvertPanel.Controls.Add(Me.OverwriteCheckBox)
+        Me.ConvertPanel.Controls.Add(Me.SameFolderCheckBox)
+        Me.ConvertPanel.Controls.Add(Me.CancelConvertButton)
+        Me.ConvertPanel.Controls.Add(Me.TargetFolderButton)
+        Me.ConvertPanel.Controls.Add(Me.ConvertButton)
+        Me.ConvertPanel.Controls.Add(Me.TargetFolderTextBox)
+        Me.ConvertPanel.Controls.Add(Me.TargetFolderCheckBox)
+        Me.ConvertPanel.Location = New System.Drawing.Point(113, 159)
+        Me.ConvertPanel.Name = StringTable.GetString270()
+        Me.ConvertPanel.Size = New System.Drawing.Size(377, 240)
+        Me.ConvertPanel.TabIndex = 117
+        Me.ConvertPanel.Visible = False
         '
         'DetailPanel
         '
@@ -809,25 +809,25 @@ Partial Class MainForm
         Me.DetailTitleLabel.TabIndex = 75
         Me.DetailTitleLabel.Text = StringTable.GetString273()
         '
-        'DetailTextBox
+        'SuffixTextBox
         '
-        Me.DetailTextBox.Location = New System.Drawing.Point(161, 152)
-        Me.DetailTextBox.Name = StringTable.GetString274()
-        Me.DetailTextBox.Size = New System.Drawing.Size(90, 21)
-        Me.DetailTextBox.TabIndex = 74
-        Me.DetailTextBox.Text = StringTable.GetString275()
+        Me.SuffixTextBox.Location = New System.Drawing.Point(161, 152)
+        Me.SuffixTextBox.Name = StringTable.GetString274()
+        Me.SuffixTextBox.Size = New System.Drawing.Size(90, 21)
+        Me.SuffixTextBox.TabIndex = 74
+        Me.SuffixTextBox.Text = StringTable.GetString275()
         '
-        'InputLabel
+        'SuffixLabel
         '
-        Me.InputLabel.AutoSize = True
-        Me.InputLabel.Font = New System.Drawing.Font(StringTable.GetString5(), 9.0!)
-        Me.InputLabel.ForeColor = System.Drawing.Color.IndianRed
-        Me.InputLabel.ImeMode = System.Windows.Forms.ImeMode.NoControl
-        Me.InputLabel.Location = New System.Drawing.Point(17, 155)
-        Me.InputLabel.Name = StringTable.GetString276()
-        Me.InputLabel.Size = New System.Drawing.Size(137, 14)
-        Me.InputLabel.TabIndex = 73
-        Me.InputLabel.Text = StringTable.GetString277()
+        Me.SuffixLabel.AutoSize = True
+        Me.SuffixLabel.Font = New System.Drawing.Font(StringTable.GetString5(), 9.0!)
+        Me.SuffixLabel.ForeColor = System.Drawing.Color.IndianRed
+        Me.SuffixLabel.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.SuffixLabel.Location = New System.Drawing.Point(17, 155)
+        Me.SuffixLabel.Name = StringTable.GetString276()
+        Me.SuffixLabel.Size = New System.Drawing.Size(137, 14)
+        Me.SuffixLabel.TabIndex = 73
+        Me.SuffixLabel.Text = StringTable.GetString277()
         '
         'ThirdPanel
         '
@@ -901,116 +901,116 @@ Partial Class MainForm
         Me.NinthPanel.Size = New System.Drawing.Size(390, 2)
         Me.NinthPanel.TabIndex = 22
         '
-        'FirstCheckBox
+        'OverwriteCheckBox
         '
-        Me.FirstCheckBox.AutoSize = True
-        Me.FirstCheckBox.Checked = True
-        Me.FirstCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.FirstCheckBox.Font = New System.Drawing.Font(StringTable.GetString5(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FirstCheckBox.ForeColor = System.Drawing.Color.IndianRed
-        Me.FirstCheckBox.Location = New System.Drawing.Point(47, 86)
-        Me.FirstCheckBox.Name = StringTable.GetString287()
-        Me.FirstCheckBox.Size = New System.Drawing.Size(321, 17)
-        Me.FirstCheckBox.TabIndex = 19
-        Me.FirstCheckBox.Text = StringTable.GetString288()
-        Me.FirstCheckBox.UseVisualStyleBackColor = True
+        Me.OverwriteCheckBox.AutoSize = True
+        Me.OverwriteCheckBox.Checked = True
+        Me.OverwriteCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.OverwriteCheckBox.Font = New System.Drawing.Font(StringTable.GetString5(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.OverwriteCheckBox.ForeColor = System.Drawing.Color.IndianRed
+        Me.OverwriteCheckBox.Location = New System.Drawing.Point(47, 86)
+        Me.OverwriteCheckBox.Name = StringTable.GetString287()
+        Me.OverwriteCheckBox.Size = New System.Drawing.Size(321, 17)
+        Me.OverwriteCheckBox.TabIndex = 19
+        Me.OverwriteCheckBox.Text = StringTable.GetString288()
+        Me.OverwriteCheckBox.UseVisualStyleBackColor = True
         '
-        'SecondCheckBox
+        'SameFolderCheckBox
         '
-        Me.SecondCheckBox.AutoSize = True
-        Me.SecondCheckBox.Font = New System.Drawing.Font(StringTable.GetString5(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SecondCheckBox.ForeColor = System.Drawing.Color.IndianRed
-        Me.SecondCheckBox.Location = New System.Drawing.Point(28, 118)
-        Me.SecondCheckBox.Name = StringTable.GetString289()
-        Me.SecondCheckBox.Size = New System.Drawing.Size(225, 18)
-        Me.SecondCheckBox.TabIndex = 17
-        Me.SecondCheckBox.Text = StringTable.GetString290()
-        Me.SecondCheckBox.UseVisualStyleBackColor = True
+        Me.SameFolderCheckBox.AutoSize = True
+        Me.SameFolderCheckBox.Font = New System.Drawing.Font(StringTable.GetString5(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SameFolderCheckBox.ForeColor = System.Drawing.Color.IndianRed
+        Me.SameFolderCheckBox.Location = New System.Drawing.Point(28, 118)
+        Me.SameFolderCheckBox.Name = StringTable.GetString289()
+        Me.SameFolderCheckBox.Size = New System.Drawing.Size(225, 18)
+        Me.SameFolderCheckBox.TabIndex = 17
+        Me.SameFolderCheckBox.Text = StringTable.GetString290()
+        Me.SameFolderCheckBox.UseVisualStyleBackColor = True
         '
-        'FirstButton
+        'CancelConvertButton
         '
-        Me.FirstButton.BackColor = System.Drawing.Color.IndianRed
-        Me.FirstButton.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.FirstButton.Font = New System.Drawing.Font(StringTable.GetString202(), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FirstButton.ForeColor = System.Drawing.Color.GhostWhite
-        Me.FirstButton.Location = New System.Drawing.Point(192, 197)
-        Me.FirstButton.Name = StringTable.GetString291()
-        Me.FirstButton.Size = New System.Drawing.Size(175, 31)
-        Me.FirstButton.TabIndex = 13
-        Me.FirstButton.Text = StringTable.GetString292()
-        Me.FirstButton.UseVisualStyleBackColor = False
+        Me.CancelConvertButton.BackColor = System.Drawing.Color.IndianRed
+        Me.CancelConvertButton.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.CancelConvertButton.Font = New System.Drawing.Font(StringTable.GetString202(), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CancelConvertButton.ForeColor = System.Drawing.Color.GhostWhite
+        Me.CancelConvertButton.Location = New System.Drawing.Point(192, 197)
+        Me.CancelConvertButton.Name = StringTable.GetString291()
+        Me.CancelConvertButton.Size = New System.Drawing.Size(175, 31)
+        Me.CancelConvertButton.TabIndex = 13
+        Me.CancelConvertButton.Text = StringTable.GetString292()
+        Me.CancelConvertButton.UseVisualStyleBackColor = False
         '
-        'SecondButton
+        'TargetFolderButton
         '
-        Me.SecondButton.BackColor = System.Drawing.Color.IndianRed
-        Me.SecondButton.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.SecondButton.Font = New System.Drawing.Font(StringTable.GetString5(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SecondButton.ForeColor = System.Drawing.Color.GhostWhite
-        Me.SecondButton.Location = New System.Drawing.Point(304, 57)
-        Me.SecondButton.Name = StringTable.GetString293()
-        Me.SecondButton.Size = New System.Drawing.Size(58, 23)
-        Me.SecondButton.TabIndex = 16
-        Me.SecondButton.Text = StringTable.GetString294()
-        Me.SecondButton.UseVisualStyleBackColor = False
+        Me.TargetFolderButton.BackColor = System.Drawing.Color.IndianRed
+        Me.TargetFolderButton.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.TargetFolderButton.Font = New System.Drawing.Font(StringTable.GetString5(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TargetFolderButton.ForeColor = System.Drawing.Color.GhostWhite
+        Me.TargetFolderButton.Location = New System.Drawing.Point(304, 57)
+        Me.TargetFolderButton.Name = StringTable.GetString293()
+        Me.TargetFolderButton.Size = New System.Drawing.Size(58, 23)
+        Me.TargetFolderButton.TabIndex = 16
+        Me.TargetFolderButton.Text = StringTable.GetString294()
+        Me.TargetFolderButton.UseVisualStyleBackColor = False
         '
-        'ThirdButton
+        'ConvertButton
         '
-        Me.ThirdButton.BackColor = System.Drawing.Color.IndianRed
-        Me.ThirdButton.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.ThirdButton.Font = New System.Drawing.Font(StringTable.GetString202(), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ThirdButton.ForeColor = System.Drawing.Color.GhostWhite
-        Me.ThirdButton.Location = New System.Drawing.Point(9, 197)
-        Me.ThirdButton.Name = StringTable.GetString295()
-        Me.ThirdButton.Size = New System.Drawing.Size(175, 31)
-        Me.ThirdButton.TabIndex = 13
-        Me.ThirdButton.Text = StringTable.GetString296()
-        Me.ThirdButton.UseVisualStyleBackColor = False
+        Me.ConvertButton.BackColor = System.Drawing.Color.IndianRed
+        Me.ConvertButton.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.ConvertButton.Font = New System.Drawing.Font(StringTable.GetString202(), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ConvertButton.ForeColor = System.Drawing.Color.GhostWhite
+        Me.ConvertButton.Location = New System.Drawing.Point(9, 197)
+        Me.ConvertButton.Name = StringTable.GetString295()
+        Me.ConvertButton.Size = New System.Drawing.Size(175, 31)
+        Me.ConvertButton.TabIndex = 13
+        Me.ConvertButton.Text = StringTable.GetString296()
+        Me.ConvertButton.UseVisualStyleBackColor = False
         '
-        'InputTextBox
+        'TargetFolderTextBox
         '
-        Me.InputTextBox.Font = New System.Drawing.Font(StringTable.GetString5(), 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.InputTextBox.Location = New System.Drawing.Point(47, 60)
-        Me.InputTextBox.Name = StringTable.GetString297()
-        Me.InputTextBox.ReadOnly = True
-        Me.InputTextBox.Size = New System.Drawing.Size(255, 18)
-        Me.InputTextBox.TabIndex = 15
+        Me.TargetFolderTextBox.Font = New System.Drawing.Font(StringTable.GetString5(), 6.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TargetFolderTextBox.Location = New System.Drawing.Point(47, 60)
+        Me.TargetFolderTextBox.Name = StringTable.GetString297()
+        Me.TargetFolderTextBox.ReadOnly = True
+        Me.TargetFolderTextBox.Size = New System.Drawing.Size(255, 18)
+        Me.TargetFolderTextBox.TabIndex = 15
         '
-        'ThirdCheckBox
+        'TargetFolderCheckBox
         '
-        Me.ThirdCheckBox.AutoSize = True
-        Me.ThirdCheckBox.Checked = True
-        Me.ThirdCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.ThirdCheckBox.Font = New System.Drawing.Font(StringTable.GetString5(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ThirdCheckBox.ForeColor = System.Drawing.Color.IndianRed
-        Me.ThirdCheckBox.Location = New System.Drawing.Point(28, 37)
-        Me.ThirdCheckBox.Name = StringTable.GetString298()
-        Me.ThirdCheckBox.Size = New System.Drawing.Size(257, 18)
-        Me.ThirdCheckBox.TabIndex = 12
-        Me.ThirdCheckBox.Text = StringTable.GetString299()
-        Me.ThirdCheckBox.UseVisualStyleBackColor = True
+        Me.TargetFolderCheckBox.AutoSize = True
+        Me.TargetFolderCheckBox.Checked = True
+        Me.TargetFolderCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.TargetFolderCheckBox.Font = New System.Drawing.Font(StringTable.GetString5(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TargetFolderCheckBox.ForeColor = System.Drawing.Color.IndianRed
+        Me.TargetFolderCheckBox.Location = New System.Drawing.Point(28, 37)
+        Me.TargetFolderCheckBox.Name = StringTable.GetString298()
+        Me.TargetFolderCheckBox.Size = New System.Drawing.Size(257, 18)
+        Me.TargetFolderCheckBox.TabIndex = 12
+        Me.TargetFolderCheckBox.Text = StringTable.GetString299()
+        Me.TargetFolderCheckBox.UseVisualStyleBackColor = True
         '
         'SettingsPanel
         '
         Me.SettingsPanel.BackColor = System.Drawing.Color.WhiteSmoke
         Me.SettingsPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.SettingsPanel.Controls.Add(Me.EnableCheckBox)
+        Me.SettingsPanel.Controls.Add(Me.AllFilesCheckBox)
         Me.SettingsPanel.Controls.Add(Me.VisibleCheckBox)
         Me.SettingsPanel.Controls.Add(Me.OptionsGroup)
-        Me.SettingsPanel.Controls.Add(Me.ApplyButton)
-        Me.SettingsPanel.Controls.Add(Me.OptionRadioA)
-        Me.SettingsPanel.Controls.Add(Me.OptionRadioB)
+        Me.SettingsPanel.Controls.Add(Me.ChangeFolderButton)
+        Me.SettingsPanel.Controls.Add(Me.NativeDirectoryRadioButton)
+        Me.SettingsPanel.Controls.Add(Me.AllDirectoriesRadioButton)
         Me.SettingsPanel.Controls.Add(Me.OptionPanel)
-        Me.SettingsPanel.Controls.Add(Me.HintLabel)
+        Me.SettingsPanel.Controls.Add(Me.SelectedDirectoryLabel)
         Me.SettingsPanel.Controls.Add(Me.SummaryLabel)
-        Me.SettingsPanel.Controls.Add(Me.NotifyCheckBox)
+        Me.SettingsPanel.Controls.Add(Me.PresentationFilesCheckBox)
         Me.SettingsPanel.Controls.Add(Me.FooterPanel)
         Me.SettingsPanel.Controls.Add(Me.BottomBorderPanel)
         Me.SettingsPanel.Controls.Add(Me.LeftBorderPanel)
         Me.SettingsPanel.Controls.Add(Me.TopPanel)
         Me.SettingsPanel.Controls.Add(Me.TopBorderPanel)
         Me.SettingsPanel.Controls.Add(Me.MiddlePanel)
-        Me.SettingsPanel.Controls.Add(Me.OkButton)
-        Me.SettingsPanel.Controls.Add(Me.CancelButton)
+        Me.SettingsPanel.Controls.Add(Me.CancelLoadButton)
+        Me.SettingsPanel.Controls.Add(Me.LoadFilesButton)
         Me.SettingsPanel.Controls.Add(Me.SidePanel)
         Me.SettingsPanel.Controls.Add(Me.ErrorLabel)
         Me.SettingsPanel.Location = New System.Drawing.Point(250, 134)
@@ -1019,19 +1019,19 @@ Partial Class MainForm
         Me.SettingsPanel.TabIndex = 119
         Me.SettingsPanel.Visible = False
         '
-        'EnableCheckBox
+        'AllFilesCheckBox
         '
-        Me.EnableCheckBox.Checked = True
-        Me.EnableCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.EnableCheckBox.Font = New System.Drawing.Font(StringTable.GetString202(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.EnableCheckBox.ForeColor = System.Drawing.Color.IndianRed
-        Me.EnableCheckBox.Location = New System.Drawing.Point(16, 103)
-        Me.EnableCheckBox.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
-        Me.EnableCheckBox.Name = StringTable.GetString301()
-        Me.EnableCheckBox.Size = New System.Drawing.Size(135, 22)
-        Me.EnableCheckBox.TabIndex = 79
-        Me.EnableCheckBox.Text = StringTable.GetString302()
-        Me.EnableCheckBox.UseVisualStyleBackColor = True
+        Me.AllFilesCheckBox.Checked = True
+        Me.AllFilesCheckBox.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.AllFilesCheckBox.Font = New System.Drawing.Font(StringTable.GetString202(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.AllFilesCheckBox.ForeColor = System.Drawing.Color.IndianRed
+        Me.AllFilesCheckBox.Location = New System.Drawing.Point(16, 103)
+        Me.AllFilesCheckBox.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
+        Me.AllFilesCheckBox.Name = StringTable.GetString301()
+        Me.AllFilesCheckBox.Size = New System.Drawing.Size(135, 22)
+        Me.AllFilesCheckBox.TabIndex = 79
+        Me.AllFilesCheckBox.Text = StringTable.GetString302()
+        Me.AllFilesCheckBox.UseVisualStyleBackColor = True
         '
         'VisibleCheckBox
         '
@@ -1048,8 +1048,8 @@ Partial Class MainForm
         '
         'OptionsGroup
         '
-        Me.OptionsGroup.Controls.Add(Me.SelectionCombo)
-        Me.OptionsGroup.Controls.Add(Me.ArchiveCheckBox)
+        Me.OptionsGroup.Controls.Add(Me.LoadOnlyComboBox)
+        Me.OptionsGroup.Controls.Add(Me.LoadOnlyCheckBox)
         Me.OptionsGroup.Font = New System.Drawing.Font(StringTable.GetString202(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OptionsGroup.ForeColor = System.Drawing.Color.Maroon
         Me.OptionsGroup.Location = New System.Drawing.Point(11, 160)
@@ -1058,67 +1058,67 @@ Partial Class MainForm
         Me.OptionsGroup.TabIndex = 84
         Me.OptionsGroup.TabStop = False
         '
-        'SelectionCombo
+        'LoadOnlyComboBox
         '
-        Me.SelectionCombo.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.SelectionCombo.Enabled = False
-        Me.SelectionCombo.FormattingEnabled = True
-        Me.SelectionCombo.Items.AddRange(New Object() {StringTable.GetString306(), StringTable.GetString307(), StringTable.GetString308(), StringTable.GetString309()})
-        Me.SelectionCombo.Location = New System.Drawing.Point(5, 26)
-        Me.SelectionCombo.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
-        Me.SelectionCombo.Name = StringTable.GetString310()
-        Me.SelectionCombo.Size = New System.Drawing.Size(97, 24)
-        Me.SelectionCombo.TabIndex = 2
+        Me.LoadOnlyComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.LoadOnlyComboBox.Enabled = False
+        Me.LoadOnlyComboBox.FormattingEnabled = True
+        Me.LoadOnlyComboBox.Items.AddRange(New Object() {StringTable.GetString306(), StringTable.GetString307(), StringTable.GetString308(), StringTable.GetString309()})
+        Me.LoadOnlyComboBox.Location = New System.Drawing.Point(5, 26)
+        Me.LoadOnlyComboBox.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
+        Me.LoadOnlyComboBox.Name = StringTable.GetString310()
+        Me.LoadOnlyComboBox.Size = New System.Drawing.Size(97, 24)
+        Me.LoadOnlyComboBox.TabIndex = 2
         '
-        'ArchiveCheckBox
+        'LoadOnlyCheckBox
         '
-        Me.ArchiveCheckBox.Font = New System.Drawing.Font(StringTable.GetString202(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ArchiveCheckBox.ForeColor = System.Drawing.Color.IndianRed
-        Me.ArchiveCheckBox.Location = New System.Drawing.Point(6, -10)
-        Me.ArchiveCheckBox.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
-        Me.ArchiveCheckBox.Name = StringTable.GetString311()
-        Me.ArchiveCheckBox.Size = New System.Drawing.Size(100, 36)
-        Me.ArchiveCheckBox.TabIndex = 80
-        Me.ArchiveCheckBox.Text = StringTable.GetString312()
-        Me.ArchiveCheckBox.UseVisualStyleBackColor = True
+        Me.LoadOnlyCheckBox.Font = New System.Drawing.Font(StringTable.GetString202(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LoadOnlyCheckBox.ForeColor = System.Drawing.Color.IndianRed
+        Me.LoadOnlyCheckBox.Location = New System.Drawing.Point(6, -10)
+        Me.LoadOnlyCheckBox.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
+        Me.LoadOnlyCheckBox.Name = StringTable.GetString311()
+        Me.LoadOnlyCheckBox.Size = New System.Drawing.Size(100, 36)
+        Me.LoadOnlyCheckBox.TabIndex = 80
+        Me.LoadOnlyCheckBox.Text = StringTable.GetString312()
+        Me.LoadOnlyCheckBox.UseVisualStyleBackColor = True
         '
-        'ApplyButton
+        'ChangeFolderButton
         '
-        Me.ApplyButton.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.ApplyButton.Font = New System.Drawing.Font(StringTable.GetString261(), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ApplyButton.ForeColor = System.Drawing.Color.IndianRed
-        Me.ApplyButton.Location = New System.Drawing.Point(183, 39)
-        Me.ApplyButton.Name = StringTable.GetString313()
-        Me.ApplyButton.Size = New System.Drawing.Size(167, 22)
-        Me.ApplyButton.TabIndex = 83
-        Me.ApplyButton.Text = StringTable.GetString314()
-        Me.ApplyButton.UseVisualStyleBackColor = True
+        Me.ChangeFolderButton.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.ChangeFolderButton.Font = New System.Drawing.Font(StringTable.GetString261(), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ChangeFolderButton.ForeColor = System.Drawing.Color.IndianRed
+        Me.ChangeFolderButton.Location = New System.Drawing.Point(183, 39)
+        Me.ChangeFolderButton.Name = StringTable.GetString313()
+        Me.ChangeFolderButton.Size = New System.Drawing.Size(167, 22)
+        Me.ChangeFolderButton.TabIndex = 83
+        Me.ChangeFolderButton.Text = StringTable.GetString314()
+        Me.ChangeFolderButton.UseVisualStyleBackColor = True
         '
-        'OptionRadioA
+        'NativeDirectoryRadioButton
         '
-        Me.OptionRadioA.AutoSize = True
-        Me.OptionRadioA.Font = New System.Drawing.Font(StringTable.GetString202(), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.OptionRadioA.ForeColor = System.Drawing.Color.IndianRed
-        Me.OptionRadioA.Location = New System.Drawing.Point(159, 230)
-        Me.OptionRadioA.Name = StringTable.GetString315()
-        Me.OptionRadioA.Size = New System.Drawing.Size(150, 22)
-        Me.OptionRadioA.TabIndex = 82
-        Me.OptionRadioA.Text = StringTable.GetString316()
-        Me.OptionRadioA.UseVisualStyleBackColor = True
+        Me.NativeDirectoryRadioButton.AutoSize = True
+        Me.NativeDirectoryRadioButton.Font = New System.Drawing.Font(StringTable.GetString202(), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.NativeDirectoryRadioButton.ForeColor = System.Drawing.Color.IndianRed
+        Me.NativeDirectoryRadioButton.Location = New System.Drawing.Point(159, 230)
+        Me.NativeDirectoryRadioButton.Name = StringTable.GetString315()
+        Me.NativeDirectoryRadioButton.Size = New System.Drawing.Size(150, 22)
+        Me.NativeDirectoryRadioButton.TabIndex = 82
+        Me.NativeDirectoryRadioButton.Text = StringTable.GetString316()
+        Me.NativeDirectoryRadioButton.UseVisualStyleBackColor = True
         '
-        'OptionRadioB
+        'AllDirectoriesRadioButton
         '
-        Me.OptionRadioB.AutoSize = True
-        Me.OptionRadioB.Checked = True
-        Me.OptionRadioB.Font = New System.Drawing.Font(StringTable.GetString202(), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.OptionRadioB.ForeColor = System.Drawing.Color.IndianRed
-        Me.OptionRadioB.Location = New System.Drawing.Point(18, 230)
-        Me.OptionRadioB.Name = StringTable.GetString317()
-        Me.OptionRadioB.Size = New System.Drawing.Size(133, 22)
-        Me.OptionRadioB.TabIndex = 82
-        Me.OptionRadioB.TabStop = True
-        Me.OptionRadioB.Text = StringTable.GetString318()
-        Me.OptionRadioB.UseVisualStyleBackColor = True
+        Me.AllDirectoriesRadioButton.AutoSize = True
+        Me.AllDirectoriesRadioButton.Checked = True
+        Me.AllDirectoriesRadioButton.Font = New System.Drawing.Font(StringTable.GetString202(), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.AllDirectoriesRadioButton.ForeColor = System.Drawing.Color.IndianRed
+        Me.AllDirectoriesRadioButton.Location = New System.Drawing.Point(18, 230)
+        Me.AllDirectoriesRadioButton.Name = StringTable.GetString317()
+        Me.AllDirectoriesRadioButton.Size = New System.Drawing.Size(133, 22)
+        Me.AllDirectoriesRadioButton.TabIndex = 82
+        Me.AllDirectoriesRadioButton.TabStop = True
+        Me.AllDirectoriesRadioButton.Text = StringTable.GetString318()
+        Me.AllDirectoriesRadioButton.UseVisualStyleBackColor = True
         '
         'OptionPanel
         '
@@ -1129,16 +1129,16 @@ Partial Class MainForm
         Me.OptionPanel.Size = New System.Drawing.Size(335, 1)
         Me.OptionPanel.TabIndex = 81
         '
-        'HintLabel
+        'SelectedDirectoryLabel
         '
-        Me.HintLabel.Font = New System.Drawing.Font(StringTable.GetString5(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HintLabel.ForeColor = System.Drawing.Color.IndianRed
-        Me.HintLabel.Location = New System.Drawing.Point(15, 64)
-        Me.HintLabel.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.HintLabel.Name = StringTable.GetString320()
-        Me.HintLabel.Size = New System.Drawing.Size(335, 31)
-        Me.HintLabel.TabIndex = 80
-        Me.HintLabel.Text = StringTable.GetString321()
+        Me.SelectedDirectoryLabel.Font = New System.Drawing.Font(StringTable.GetString5(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SelectedDirectoryLabel.ForeColor = System.Drawing.Color.IndianRed
+        Me.SelectedDirectoryLabel.Location = New System.Drawing.Point(15, 64)
+        Me.SelectedDirectoryLabel.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.SelectedDirectoryLabel.Name = StringTable.GetString320()
+        Me.SelectedDirectoryLabel.Size = New System.Drawing.Size(335, 31)
+        Me.SelectedDirectoryLabel.TabIndex = 80
+        Me.SelectedDirectoryLabel.Text = StringTable.GetString321()
         '
         'SummaryLabel
         '
@@ -1152,17 +1152,17 @@ Partial Class MainForm
         Me.SummaryLabel.TabIndex = 80
         Me.SummaryLabel.Text = StringTable.GetString323()
         '
-        'NotifyCheckBox
+        'PresentationFilesCheckBox
         '
-        Me.NotifyCheckBox.Font = New System.Drawing.Font(StringTable.GetString202(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NotifyCheckBox.ForeColor = System.Drawing.Color.IndianRed
-        Me.NotifyCheckBox.Location = New System.Drawing.Point(16, 130)
-        Me.NotifyCheckBox.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
-        Me.NotifyCheckBox.Name = StringTable.GetString324()
-        Me.NotifyCheckBox.Size = New System.Drawing.Size(332, 22)
-        Me.NotifyCheckBox.TabIndex = 79
-        Me.NotifyCheckBox.Text = StringTable.GetString325()
-        Me.NotifyCheckBox.UseVisualStyleBackColor = True
+        Me.PresentationFilesCheckBox.Font = New System.Drawing.Font(StringTable.GetString202(), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PresentationFilesCheckBox.ForeColor = System.Drawing.Color.IndianRed
+        Me.PresentationFilesCheckBox.Location = New System.Drawing.Point(16, 130)
+        Me.PresentationFilesCheckBox.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
+        Me.PresentationFilesCheckBox.Name = StringTable.GetString324()
+        Me.PresentationFilesCheckBox.Size = New System.Drawing.Size(332, 22)
+        Me.PresentationFilesCheckBox.TabIndex = 79
+        Me.PresentationFilesCheckBox.Text = StringTable.GetString325()
+        Me.PresentationFilesCheckBox.UseVisualStyleBackColor = True
         '
         'FooterPanel
         '
@@ -1222,31 +1222,31 @@ Partial Class MainForm
         Me.MiddlePanel.Size = New System.Drawing.Size(335, 1)
         Me.MiddlePanel.TabIndex = 31
         '
-        'OkButton
+        'CancelLoadButton
         '
-        Me.OkButton.BackColor = System.Drawing.Color.IndianRed
-        Me.OkButton.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.OkButton.Font = New System.Drawing.Font(StringTable.GetString261(), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.OkButton.ForeColor = System.Drawing.Color.GhostWhite
-        Me.OkButton.Location = New System.Drawing.Point(176, 257)
-        Me.OkButton.Name = StringTable.GetString332()
-        Me.OkButton.Size = New System.Drawing.Size(107, 25)
-        Me.OkButton.TabIndex = 30
-        Me.OkButton.Text = StringTable.GetString292()
-        Me.OkButton.UseVisualStyleBackColor = False
+        Me.CancelLoadButton.BackColor = System.Drawing.Color.IndianRed
+        Me.CancelLoadButton.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.CancelLoadButton.Font = New System.Drawing.Font(StringTable.GetString261(), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CancelLoadButton.ForeColor = System.Drawing.Color.GhostWhite
+        Me.CancelLoadButton.Location = New System.Drawing.Point(176, 257)
+        Me.CancelLoadButton.Name = StringTable.GetString332()
+        Me.CancelLoadButton.Size = New System.Drawing.Size(107, 25)
+        Me.CancelLoadButton.TabIndex = 30
+        Me.CancelLoadButton.Text = StringTable.GetString292()
+        Me.CancelLoadButton.UseVisualStyleBackColor = False
         '
-        'CancelButton
+        'LoadFilesButton
         '
-        Me.CancelButton.BackColor = System.Drawing.Color.IndianRed
-        Me.CancelButton.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.CancelButton.Font = New System.Drawing.Font(StringTable.GetString261(), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelButton.ForeColor = System.Drawing.Color.GhostWhite
-        Me.CancelButton.Location = New System.Drawing.Point(70, 257)
-        Me.CancelButton.Name = StringTable.GetString333()
-        Me.CancelButton.Size = New System.Drawing.Size(100, 25)
-        Me.CancelButton.TabIndex = 29
-        Me.CancelButton.Text = StringTable.GetString334()
-        Me.CancelButton.UseVisualStyleBackColor = False
+        Me.LoadFilesButton.BackColor = System.Drawing.Color.IndianRed
+        Me.LoadFilesButton.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.LoadFilesButton.Font = New System.Drawing.Font(StringTable.GetString261(), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LoadFilesButton.ForeColor = System.Drawing.Color.GhostWhite
+        Me.LoadFilesButton.Location = New System.Drawing.Point(70, 257)
+        Me.LoadFilesButton.Name = StringTable.GetString333()
+        Me.LoadFilesButton.Size = New System.Drawing.Size(100, 25)
+        Me.LoadFilesButton.TabIndex = 29
+        Me.LoadFilesButton.Text = StringTable.GetString334()
+        Me.LoadFilesButton.UseVisualStyleBackColor = False
         '
         'SidePanel
         '
@@ -1269,42 +1269,42 @@ Partial Class MainForm
         Me.ErrorLabel.Text = StringTable.GetString337()
         Me.ErrorLabel.UseMnemonic = False
         '
-        'GetOtpPanel
+        'OtpPanel
         '
-        Me.GetOtpPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.GetOtpPanel.Controls.Add(Me.GetStatusLabel)
-        Me.GetOtpPanel.Controls.Add(Me.GetDetailLabel)
-        Me.GetOtpPanel.Location = New System.Drawing.Point(321, 280)
-        Me.GetOtpPanel.Name = StringTable.GetString56()
-        Me.GetOtpPanel.Size = New System.Drawing.Size(175, 48)
-        Me.GetOtpPanel.TabIndex = 120
-        Me.GetOtpPanel.Visible = False
+        Me.OtpPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.OtpPanel.Controls.Add(Me.OtpStatusLabel)
+        Me.OtpPanel.Controls.Add(Me.DetailLabel)
+        Me.OtpPanel.Location = New System.Drawing.Point(321, 280)
+        Me.OtpPanel.Name = StringTable.GetString56()
+        Me.OtpPanel.Size = New System.Drawing.Size(175, 48)
+        Me.OtpPanel.TabIndex = 120
+        Me.OtpPanel.Visible = False
         '
-        'GetStatusLabel
+        'OtpStatusLabel
         '
-        Me.GetStatusLabel.AutoSize = True
-        Me.GetStatusLabel.BackColor = System.Drawing.Color.Transparent
-        Me.GetStatusLabel.Font = New System.Drawing.Font(StringTable.GetString5(), 8.25!)
-        Me.GetStatusLabel.ForeColor = System.Drawing.Color.Black
-        Me.GetStatusLabel.ImeMode = System.Windows.Forms.ImeMode.NoControl
-        Me.GetStatusLabel.Location = New System.Drawing.Point(50, 17)
-        Me.GetStatusLabel.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
-        Me.GetStatusLabel.Name = StringTable.GetString57()
-        Me.GetStatusLabel.Size = New System.Drawing.Size(79, 13)
-        Me.GetStatusLabel.TabIndex = 60
-        Me.GetStatusLabel.Text = StringTable.GetString58()
+        Me.OtpStatusLabel.AutoSize = True
+        Me.OtpStatusLabel.BackColor = System.Drawing.Color.Transparent
+        Me.OtpStatusLabel.Font = New System.Drawing.Font(StringTable.GetString5(), 8.25!)
+        Me.OtpStatusLabel.ForeColor = System.Drawing.Color.Black
+        Me.OtpStatusLabel.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.OtpStatusLabel.Location = New System.Drawing.Point(50, 17)
+        Me.OtpStatusLabel.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
+        Me.OtpStatusLabel.Name = StringTable.GetString57()
+        Me.OtpStatusLabel.Size = New System.Drawing.Size(79, 13)
+        Me.OtpStatusLabel.TabIndex = 60
+        Me.OtpStatusLabel.Text = StringTable.GetString58()
         '
-        'GetDetailLabel
+        'DetailLabel
         '
-        Me.GetDetailLabel.BackColor = System.Drawing.Color.White
-        Me.GetDetailLabel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.GetDetailLabel.Image = CType(resources.GetObject(StringTable.GetString59()), System.Drawing.Image)
-        Me.GetDetailLabel.ImeMode = System.Windows.Forms.ImeMode.NoControl
-        Me.GetDetailLabel.Location = New System.Drawing.Point(3, 3)
-        Me.GetDetailLabel.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.GetDetailLabel.Name = StringTable.GetString10()
-        Me.GetDetailLabel.Size = New System.Drawing.Size(40, 39)
-        Me.GetDetailLabel.TabIndex = 59
+        Me.DetailLabel.BackColor = System.Drawing.Color.White
+        Me.DetailLabel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.DetailLabel.Image = CType(resources.GetObject(StringTable.GetString59()), System.Drawing.Image)
+        Me.DetailLabel.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.DetailLabel.Location = New System.Drawing.Point(3, 3)
+        Me.DetailLabel.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.DetailLabel.Name = StringTable.GetString10()
+        Me.DetailLabel.Size = New System.Drawing.Size(40, 39)
+        Me.DetailLabel.TabIndex = 59
         '
         'MainForm
         '
@@ -1313,10 +1313,10 @@ Partial Class MainForm
         Me.BackColor = System.Drawing.Color.WhiteSmoke
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
         Me.ClientSize = New System.Drawing.Size(816, 608)
-        Me.Controls.Add(Me.GetOtpPanel)
-        Me.Controls.Add(Me.SecondPanel)
+        Me.Controls.Add(Me.OtpPanel)
+        Me.Controls.Add(Me.ConvertPanel)
         Me.Controls.Add(Me.StatusLabel)
-        Me.Controls.Add(Me.FirstPanel)
+        Me.Controls.Add(Me.MainPanel)
         Me.Controls.Add(Me.SettingsPanel)
         Me.DoubleBuffered = True
         Me.Font = New System.Drawing.Font(StringTable.GetString5(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -1327,7 +1327,7 @@ Partial Class MainForm
         Me.Text = StringTable.GetString340()
         Me.ItemContextMenu.ResumeLayout(False)
         Me.SecondContextMenu.ResumeLayout(False)
-        Me.FirstPanel.ResumeLayout(False)
+        Me.MainPanel.ResumeLayout(False)
         Me.LayoutTable.ResumeLayout(False)
         Me.LayoutTable.PerformLayout()
         Me.MainMenuStrip.ResumeLayout(False)
@@ -1344,14 +1344,14 @@ Partial Class MainForm
         Me.CategoryPanel.PerformLayout()
         Me.FilterPanel.ResumeLayout(False)
         Me.FilterPanel.PerformLayout()
-        Me.GetMainPanel.ResumeLayout(False)
-        Me.SecondPanel.ResumeLayout(False)
-        Me.SecondPanel.PerformLayout()
+        Me.StopPanel.ResumeLayout(False)
+        Me.ConvertPanel.ResumeLayout(False)
+        Me.ConvertPanel.PerformLayout()
         Me.SettingsPanel.ResumeLayout(False)
         Me.SettingsPanel.PerformLayout()
         Me.OptionsGroup.ResumeLayout(False)
-        Me.GetOtpPanel.ResumeLayout(False)
-        Me.GetOtpPanel.PerformLayout()
+        Me.OtpPanel.ResumeLayout(False)
+        Me.OtpPanel.PerformLayout()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

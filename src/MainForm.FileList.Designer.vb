@@ -3,12 +3,12 @@ Partial Class MainForm
 
     Friend WithEvents Label3 As Label
     Friend WithEvents ButtonLayoutTable As TableLayoutPanel
-    Friend WithEvents StartButton As Button
-    Friend WithEvents StopButton As Button
-    Friend WithEvents ResetButton As Button
-    Friend WithEvents BrowseButton As Button
+    Friend WithEvents AddFilesButton As Button
+    Friend WithEvents AddFolderButton As Button
+    Friend WithEvents RemoveSelectedButton As Button
+    Friend WithEvents ClearFileListButton As Button
     Friend WithEvents ToolPanel As Panel
-    Friend WithEvents ToolLabel As Label
+    Friend WithEvents FilesLabel As Label
     Friend WithEvents ItemList As ListView
     Friend WithEvents NameColumn As ColumnHeader
     Friend WithEvents PathColumn As ColumnHeader
@@ -17,32 +17,32 @@ Partial Class MainForm
     Friend WithEvents StatusMessageLabel As ToolStripStatusLabel
     Friend WithEvents StatusCountLabel As ToolStripStatusLabel
     Friend WithEvents StatusTimeLabel As ToolStripStatusLabel
-    Friend WithEvents CloseButton As Button
-    Friend Shadows WithEvents HelpButton As Button
+    Friend WithEvents FolderOptionButton As Button
+    Friend WithEvents OpenTargetButton As Button
     Friend WithEvents DetailPanel As Panel
     Friend WithEvents DetailTitleLabel As Label
-    Friend WithEvents DetailTextBox As TextBox
-    Friend WithEvents InputLabel As Label
+    Friend WithEvents SuffixTextBox As TextBox
+    Friend WithEvents SuffixLabel As Label
     Friend WithEvents SettingsPanel As Panel
-    Private WithEvents EnableCheckBox As CheckBox
+    Private WithEvents AllFilesCheckBox As CheckBox
     Friend WithEvents VisibleCheckBox As CheckBox
     Friend WithEvents OptionsGroup As GroupBox
-    Friend WithEvents SelectionCombo As ComboBox
-    Private WithEvents ArchiveCheckBox As CheckBox
-    Friend WithEvents ApplyButton As Button
-    Friend WithEvents OptionRadioA As RadioButton
-    Friend WithEvents OptionRadioB As RadioButton
+    Friend WithEvents LoadOnlyComboBox As ComboBox
+    Private WithEvents LoadOnlyCheckBox As CheckBox
+    Friend WithEvents ChangeFolderButton As Button
+    Friend WithEvents NativeDirectoryRadioButton As RadioButton
+    Friend WithEvents AllDirectoriesRadioButton As RadioButton
     Friend WithEvents OptionPanel As Panel
-    Friend WithEvents HintLabel As Label
+    Friend WithEvents SelectedDirectoryLabel As Label
     Friend WithEvents SummaryLabel As Label
-    Private WithEvents NotifyCheckBox As CheckBox
+    Private WithEvents PresentationFilesCheckBox As CheckBox
     Friend WithEvents BottomBorderPanel As Panel
     Friend WithEvents LeftBorderPanel As Panel
     Friend WithEvents TopPanel As Panel
     Friend WithEvents TopBorderPanel As Panel
     Friend WithEvents MiddlePanel As Panel
-    Friend WithEvents OkButton As Button
-    Friend Shadows WithEvents CancelButton As Button
+    Friend WithEvents CancelLoadButton As Button
+    Friend WithEvents LoadFilesButton As Button
     Friend WithEvents SidePanel As Panel
     Friend WithEvents ErrorLabel As Label
     Friend WithEvents ContentPanel As Panel
@@ -55,10 +55,10 @@ Partial Class MainForm
     Friend WithEvents DescriptionLabel As Label
     Friend WithEvents ArrowLabel As Label
     Friend WithEvents HeaderPanel As Panel
-    Friend WithEvents GetSettingsButton As Button
-    Friend WithEvents GetMainPanel As Panel
-    Friend WithEvents GetStopButton As Button
-    Friend WithEvents GetOtpPanel As Panel
-    Friend WithEvents GetStatusLabel As Label
-    Friend WithEvents GetDetailLabel As Label
+    Friend WithEvents SettingsButton As Button
+    Friend WithEvents StopPanel As Panel
+    Friend WithEvents StopButton As Button
+    Friend WithEvents OtpPanel As Panel
+    Friend WithEvents OtpStatusLabel As Label
+    Friend WithEvents DetailLabel As Label
 End Class

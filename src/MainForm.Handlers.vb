@@ -48,7 +48,7 @@ Partial Public Class MainForm
 
         ' The panels are widened and DoEvents lets them paint before BeginUpdate freezes the list.
         FilterPanel.Width = 300
-        GetMainPanel.Width = 150
+        StopPanel.Width = 150
         Application.DoEvents()
 
         ItemList.BeginUpdate()
@@ -57,13 +57,13 @@ Partial Public Class MainForm
             AddFilesToList()
             _foundFiles = Nothing
         End If
-        ToolLabel.Text = StringTable.GetString75() & ItemList.Items.Count
+        FilesLabel.Text = StringTable.GetString75() & ItemList.Items.Count
         FilterPanel.Width = 0
-        GetMainPanel.Width = 0
+        StopPanel.Width = 0
         ItemList.EndUpdate()
     End Sub
-    Private Sub OnOpenFilesClick(ByVal sender As Object, ByVal e As EventArgs) Handles StartButton.Click, RootMenuItemTwo.Click
-        SecondPanel.Visible = False
+    Private Sub OnOpenFilesClick(ByVal sender As Object, ByVal e As EventArgs) Handles AddFilesButton.Click, AddFilesMenuItem.Click
+        ConvertPanel.Visible = False
         SelectFiles()
         ProgressLabel.Text = StringTable.GetString37()
         StatusTimeLabel.Text = StringTable.GetString76()
@@ -159,8 +159,8 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub OnFolderBrowseClick(ByVal sender As Object, ByVal e As EventArgs) Handles StopButton.Click, RootMenuItemThree.Click, ApplyButton.Click
-        SecondPanel.Visible = False
+    Private Sub OnFolderBrowseClick(ByVal sender As Object, ByVal e As EventArgs) Handles AddFolderButton.Click, AddFolderMenuItem.Click, ChangeFolderButton.Click
+        ConvertPanel.Visible = False
 
         BrowseFolder()
         ProgressLabel.Text = StringTable.GetString37()
@@ -174,9 +174,9 @@ Partial Public Class MainForm
         ' message.
         FolderChooser.SelectedPath = StringTable.GetString37()
         FolderChooser.ShowDialog()
-        HintLabel.Text = FolderChooser.SelectedPath
+        SelectedDirectoryLabel.Text = FolderChooser.SelectedPath
 
-        If HintLabel.Text = StringTable.GetString37() Then
+        If SelectedDirectoryLabel.Text = StringTable.GetString37() Then
             MsgBox(StringTable.GetString95(), MsgBoxStyle.OkOnly)
         Else
             ' With the box unchecked, the options frame is shown 210 above and 200 left of the
@@ -198,35 +198,35 @@ Partial Public Class MainForm
         ProgressLabel.Text = StringTable.GetString73()
         StatusTimeLabel.Text = StringTable.GetString74()
         FilterPanel.Width = 300
-        GetMainPanel.Width = 150
+        StopPanel.Width = 150
         Application.DoEvents()
         CancelRequested = False
         ItemList.BeginUpdate()
-        If System.IO.Directory.Exists(HintLabel.Text) Then
+        If System.IO.Directory.Exists(SelectedDirectoryLabel.Text) Then
             Dim nestedlevel As Integer
             Dim customà As String = StringTable.GetString96()
 
-            ' When EnableCheckBox is unchecked, the two boxes below choose the pattern.
-            ' ArchiveCheckBox wins when both are checked.
-            If EnableCheckBox.Checked = False Then
+            ' When AllFilesCheckBox is unchecked, the two boxes below choose the pattern.
+            ' LoadOnlyCheckBox wins when both are checked.
+            If AllFilesCheckBox.Checked = False Then
                 customà = StringTable.GetString37()
-                If NotifyCheckBox.Checked = True Then
+                If PresentationFilesCheckBox.Checked = True Then
                     customà = StringTable.GetString96()
                 End If
 
-                If ArchiveCheckBox.Checked = True Then
-                    customà = StringTable.GetString97() & SelectionCombo.Text
+                If LoadOnlyCheckBox.Checked = True Then
+                    customà = StringTable.GetString97() & LoadOnlyComboBox.Text
                 End If
             End If
             nestedlevel = 0
             ' Walks subfolders breadth-first. doneFolders is the queue, and numFolders tracks its
             ' length. For example, a root with 2 subfolders starts at [root] with numFolders 1,
             ' and grows to 3 entries after the root is read.
-            If OptionRadioB.Checked = True Then
+            If AllDirectoriesRadioButton.Checked = True Then
                 Dim doneFolders = New List(Of String)
                 Dim curIndex = 0
                 Dim numFolders = 0
-                doneFolders.Add(HintLabel.Text)
+                doneFolders.Add(SelectedDirectoryLabel.Text)
                 numFolders = 1
                 curIndex = 0
 
@@ -241,8 +241,8 @@ Partial Public Class MainForm
                         ' throws.
                         _foundFiles = CustomDirectory.GetFiles(direcciones0, customà.Replace(StringTable.GetString97(), StringTable.GetString98()), nestedlevel)
                         If _foundFiles.Length > 0 Then
-                            WorkerOne.RunWorkerAsync()
-                            Do While WorkerOne.IsBusy
+                            ScanWorker.RunWorkerAsync()
+                            Do While ScanWorker.IsBusy
                                 Application.DoEvents()
                             Loop
                             _foundFiles = Nothing
@@ -271,11 +271,11 @@ Partial Public Class MainForm
                 Loop While curIndex < numFolders
             Else
                 Try
-                    _foundFiles = CustomDirectory.GetFiles(HintLabel.Text, customà.Replace(StringTable.GetString97(), StringTable.GetString98()), nestedlevel)
+                    _foundFiles = CustomDirectory.GetFiles(SelectedDirectoryLabel.Text, customà.Replace(StringTable.GetString97(), StringTable.GetString98()), nestedlevel)
 
                     If _foundFiles.Length > 0 Then
-                        WorkerOne.RunWorkerAsync()
-                        Do While WorkerOne.IsBusy
+                        ScanWorker.RunWorkerAsync()
+                        Do While ScanWorker.IsBusy
                             Application.DoEvents()
                         Loop
                         _foundFiles = Nothing
@@ -290,13 +290,13 @@ Partial Public Class MainForm
             ' this early exit.
             ItemList.EndUpdate()
             FilterPanel.Width = 0
-            GetMainPanel.Width = 0
+            StopPanel.Width = 0
             Exit Sub
         End If
 
-        ToolLabel.Text = StringTable.GetString75() & ItemList.Items.Count
+        FilesLabel.Text = StringTable.GetString75() & ItemList.Items.Count
         FilterPanel.Width = 0
-        GetMainPanel.Width = 0
+        StopPanel.Width = 0
         ItemList.EndUpdate()
 
         ProgressLabel.Text = StringTable.GetString37()
@@ -308,25 +308,25 @@ Partial Public Class MainForm
     ''' This runs on the worker thread, which is why AddListItem and SetItemProperty marshal to the
     ''' form.
     ''' </summary>
-    Private Sub OnScanWorkerDoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles WorkerOne.DoWork
+    Private Sub OnScanWorkerDoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles ScanWorker.DoWork
         AddFilesToList()
     End Sub
 
-    Private Sub OnScanFolderClick(ByVal sender As Object, ByVal e As EventArgs) Handles CancelButton.Click
+    Private Sub OnScanFolderClick(ByVal sender As Object, ByVal e As EventArgs) Handles LoadFilesButton.Click
         ScanFolder()
     End Sub
-    Private Sub OnStopClick(ByVal sender As Object, ByVal e As EventArgs) Handles GetStopButton.Click
+    Private Sub OnStopClick(ByVal sender As Object, ByVal e As EventArgs) Handles StopButton.Click
         CancelRequested = True
     End Sub
-    Private Sub OnLoadOnlyCheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ArchiveCheckBox.CheckedChanged
-        SelectionCombo.Enabled = ArchiveCheckBox.Checked
+    Private Sub OnLoadOnlyCheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles LoadOnlyCheckBox.CheckedChanged
+        LoadOnlyComboBox.Enabled = LoadOnlyCheckBox.Checked
     End Sub
-    Private Sub OnHideProgressPanel(ByVal sender As Object, ByVal e As EventArgs) Handles OkButton.Click
+    Private Sub OnHideProgressPanel(ByVal sender As Object, ByVal e As EventArgs) Handles CancelLoadButton.Click
         SettingsPanel.Visible = False
     End Sub
 #End Region
-    Private Sub OnClearListClick(ByVal sender As Object, ByVal e As EventArgs) Handles BrowseButton.Click
-        SecondPanel.Visible = False
+    Private Sub OnClearListClick(ByVal sender As Object, ByVal e As EventArgs) Handles ClearFileListButton.Click
+        ConvertPanel.Visible = False
 
         If ItemList.Items.Count < 1 Then
             MsgBox(StringTable.GetString102(), MsgBoxStyle.OkOnly)
@@ -334,14 +334,14 @@ Partial Public Class MainForm
             Dim result As MsgBoxResult = MsgBox(StringTable.GetString100(), MsgBoxStyle.YesNo, StringTable.GetString101())
             If result = MsgBoxResult.Yes Then
                 ItemList.Items.Clear()
-                HelpButton.Enabled = False
+                OpenTargetButton.Enabled = False
             End If
         End If
 
-        ToolLabel.Text = StringTable.GetString75() & ItemList.Items.Count
+        FilesLabel.Text = StringTable.GetString75() & ItemList.Items.Count
     End Sub
-    Private Sub OnRemoveSelectedClick(ByVal sender As Object, ByVal e As EventArgs) Handles ResetButton.Click
-        SecondPanel.Visible = False
+    Private Sub OnRemoveSelectedClick(ByVal sender As Object, ByVal e As EventArgs) Handles RemoveSelectedButton.Click
+        ConvertPanel.Visible = False
 
         Dim item As ListViewItem
 
@@ -364,9 +364,9 @@ Partial Public Class MainForm
             Next
         End If
         If ItemList.Items.Count = 0 Then
-            HelpButton.Enabled = False
+            OpenTargetButton.Enabled = False
         End If
-        ToolLabel.Text = StringTable.GetString75() & ItemList.Items.Count
+        FilesLabel.Text = StringTable.GetString75() & ItemList.Items.Count
     End Sub
 
     Private Sub OnListKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles ItemList.KeyDown
@@ -378,7 +378,7 @@ Partial Public Class MainForm
                 ItemList.Items.Remove(item)
             Next
         End If
-        ToolLabel.Text = StringTable.GetString75() & ItemList.Items.Count
+        FilesLabel.Text = StringTable.GetString75() & ItemList.Items.Count
     End Sub
 
 #Region " Custom Settings "
@@ -397,7 +397,7 @@ Partial Public Class MainForm
 
         CategoryCombo.SelectedIndex = 0
 
-        InputTextBox.Text = System.Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
+        TargetFolderTextBox.Text = System.Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
 
 
     End Sub
@@ -432,7 +432,7 @@ Partial Public Class MainForm
 
 
 
-    Private Sub OnExitClick(ByVal sender As Object, ByVal e As EventArgs) Handles RootMenuItemFour.Click
+    Private Sub OnExitClick(ByVal sender As Object, ByVal e As EventArgs) Handles ExitMenuItem.Click
         Close()
     End Sub
 
@@ -497,27 +497,27 @@ Partial Public Class MainForm
     End Function
 
 #Region " Convert PPT to ODP "
-    Private Sub OnShowConvertPanelClick(ByVal sender As Object, ByVal e As EventArgs) Handles CloseButton.Click, RootMenuItemSix.Click
-        SecondPanel.Visible = True
+    Private Sub OnShowConvertPanelClick(ByVal sender As Object, ByVal e As EventArgs) Handles FolderOptionButton.Click, ConvertMenuItem.Click
+        ConvertPanel.Visible = True
     End Sub
-    Private Sub OnConvertClick(ByVal sender As Object, ByVal e As EventArgs) Handles ThirdButton.Click
-        SecondPanel.Visible = False
+    Private Sub OnConvertClick(ByVal sender As Object, ByVal e As EventArgs) Handles ConvertButton.Click
+        ConvertPanel.Visible = False
         ProcessItems()
     End Sub
-    Private Sub OnHideConvertPanelClick(ByVal sender As Object, ByVal e As EventArgs) Handles FirstButton.Click
-        SecondPanel.Visible = False
+    Private Sub OnHideConvertPanelClick(ByVal sender As Object, ByVal e As EventArgs) Handles CancelConvertButton.Click
+        ConvertPanel.Visible = False
     End Sub
-    Private Sub OnTargetFolderClick(ByVal sender As Object, ByVal e As EventArgs) Handles SecondButton.Click
-        FolderChooser.SelectedPath = InputTextBox.Text
+    Private Sub OnTargetFolderClick(ByVal sender As Object, ByVal e As EventArgs) Handles TargetFolderButton.Click
+        FolderChooser.SelectedPath = TargetFolderTextBox.Text
         If FolderChooser.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            InputTextBox.Text = FolderChooser.SelectedPath
+            TargetFolderTextBox.Text = FolderChooser.SelectedPath
         End If
     End Sub
     ''' <summary>
     ''' Opens the target folder in the desktop shell's folder window.
     ''' </summary>
-    Private Sub OnOpenTargetFolderClick(ByVal sender As Object, ByVal e As EventArgs) Handles HelpButton.Click
-        Process.Start(StringTable.GetString343(), """" & InputTextBox.Text & """")
+    Private Sub OnOpenTargetFolderClick(ByVal sender As Object, ByVal e As EventArgs) Handles OpenTargetButton.Click
+        Process.Start(StringTable.GetString343(), """" & TargetFolderTextBox.Text & """")
     End Sub
 
     Public Sub ProcessItems()
@@ -526,10 +526,10 @@ Partial Public Class MainForm
         ItemList.HideSelection = False
         StatusLabel.Visible = False
         CancelRequested = False
-        If ThirdCheckBox.Checked = True Then
+        If TargetFolderCheckBox.Checked = True Then
             DescriptionLabel.Text = StringTable.GetString119()
-            If System.IO.Directory.Exists(InputTextBox.Text) = False Then
-                System.IO.Directory.CreateDirectory(InputTextBox.Text)
+            If System.IO.Directory.Exists(TargetFolderTextBox.Text) = False Then
+                System.IO.Directory.CreateDirectory(TargetFolderTextBox.Text)
             End If
         End If
 
@@ -558,8 +558,8 @@ Partial Public Class MainForm
             Application.DoEvents()
             ' The worker runs one file at a time. The wait loop keeps the form responsive while
             ' the shared _current fields stay fixed for that file.
-            WorkerTwo.RunWorkerAsync()
-            Do While WorkerTwo.IsBusy
+            ConvertWorker.RunWorkerAsync()
+            Do While ConvertWorker.IsBusy
                 Application.DoEvents()
             Loop
             ' CurrentIndex is 1-based for the "n of total" display.
@@ -602,8 +602,8 @@ Partial Public Class MainForm
         StatusLabel.Visible = False
         StatusTimeLabel.Text = StringTable.GetString76()
 
-        If ThirdCheckBox.Checked = True Then
-            HelpButton.Enabled = True
+        If TargetFolderCheckBox.Checked = True Then
+            OpenTargetButton.Enabled = True
         End If
 
 
@@ -646,7 +646,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub RunQueuedWork() Handles WorkerTwo.DoWork
+    Private Sub RunQueuedWork() Handles ConvertWorker.DoWork
         ProcessSelectedFile()
     End Sub
 
@@ -656,17 +656,17 @@ Partial Public Class MainForm
     Private Const SaveAsOpenDocumentPresentation As Integer = 35
 
     ''' <summary>
-    ''' Converts _currentFileName2 on WorkerTwo's thread. The output is named after the source plus
-    ''' DetailTextBox's suffix, in InputTextBox's folder when ThirdCheckBox is checked, else (or when
-    ''' SecondCheckBox is checked) beside the source. An existing output is overwritten only when
-    ''' FirstCheckBox is checked. Any failure sets _errorOccurred.
+    ''' Converts _currentFileName2 on ConvertWorker's thread. The output is named after the source
+    ''' plus SuffixTextBox's suffix, in TargetFolderTextBox's folder when TargetFolderCheckBox is
+    ''' checked, else (or when SameFolderCheckBox is checked) beside the source. An existing output
+    ''' is overwritten only when OverwriteCheckBox is checked. Any failure sets _errorOccurred.
     ''' </summary>
     Private Sub ProcessSelectedFile()
         Try
             _outputFolder = Path.GetDirectoryName(_currentFileName2)
-            If ThirdCheckBox.Checked And Not SecondCheckBox.Checked Then _outputFolder = InputTextBox.Text
-            Dim target As String = Path.Combine(_outputFolder, Path.GetFileNameWithoutExtension(_currentFileName2) & DetailTextBox.Text & StringTable.GetString342())
-            If File.Exists(target) And Not FirstCheckBox.Checked Then
+            If TargetFolderCheckBox.Checked And Not SameFolderCheckBox.Checked Then _outputFolder = TargetFolderTextBox.Text
+            Dim target As String = Path.Combine(_outputFolder, Path.GetFileNameWithoutExtension(_currentFileName2) & SuffixTextBox.Text & StringTable.GetString342())
+            If File.Exists(target) And Not OverwriteCheckBox.Checked Then
                 SetItemProperty(ItemList, _currentItem.SubItems(2), StringTable.GetString128())
                 _errorOccurred = True
                 Exit Sub

@@ -17,10 +17,10 @@ Partial Class MainForm
     Friend WithEvents EighthMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NinthMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StatusLabel As System.Windows.Forms.Label
-    Friend WithEvents WorkerOne As System.ComponentModel.BackgroundWorker
-    Friend WithEvents WorkerTwo As System.ComponentModel.BackgroundWorker
-    Friend WithEvents FirstPanel As System.Windows.Forms.Panel
-    Friend WithEvents SecondPanel As System.Windows.Forms.Panel
+    Friend WithEvents ScanWorker As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ConvertWorker As System.ComponentModel.BackgroundWorker
+    Friend WithEvents MainPanel As System.Windows.Forms.Panel
+    Friend WithEvents ConvertPanel As System.Windows.Forms.Panel
     Friend WithEvents ThirdPanel As System.Windows.Forms.Panel
     Friend WithEvents FourthPanel As System.Windows.Forms.Panel
     Friend WithEvents FifthPanel As System.Windows.Forms.Panel
@@ -29,23 +29,23 @@ Partial Class MainForm
     Friend WithEvents EighthPanel As System.Windows.Forms.Panel
     Friend WithEvents CaptionLabel As System.Windows.Forms.Label
     Friend WithEvents NinthPanel As System.Windows.Forms.Panel
-    Friend WithEvents FirstCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents SecondCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents FirstButton As System.Windows.Forms.Button
-    Friend WithEvents SecondButton As System.Windows.Forms.Button
-    Friend WithEvents ThirdButton As System.Windows.Forms.Button
-    Friend WithEvents InputTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents ThirdCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents OverwriteCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents SameFolderCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents CancelConvertButton As System.Windows.Forms.Button
+    Friend WithEvents TargetFolderButton As System.Windows.Forms.Button
+    Friend WithEvents ConvertButton As System.Windows.Forms.Button
+    Friend WithEvents TargetFolderTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TargetFolderCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents LayoutTable As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents MainMenuStrip As System.Windows.Forms.MenuStrip
-    Friend WithEvents RootMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RootMenuItemTwo As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RootMenuItemThree As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FileMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddFilesMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddFolderMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuSeparatorOne As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents RootMenuItemFour As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RootMenuItemFive As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RootMenuItemSix As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RootMenuItemSeven As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ConvertMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RootMenuItemEight As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RootMenuItemNine As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuSeparatorTwo As System.Windows.Forms.ToolStripSeparator

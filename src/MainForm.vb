@@ -97,7 +97,6 @@ Partial Public Class MainForm
     ''' each worker runs one job at a time.
     ''' </summary>
     Friend WithEvents _myBackgroundWorker As System.ComponentModel.BackgroundWorker
-    Friend WithEvents _mainPanel As System.Windows.Forms.Panel
     Friend WithEvents _processPanel As System.Windows.Forms.Panel
     Friend WithEvents _panel4 As System.Windows.Forms.Panel
     Friend WithEvents _panel66 As System.Windows.Forms.Panel
@@ -107,19 +106,10 @@ Partial Public Class MainForm
     Friend WithEvents _panel13 As System.Windows.Forms.Panel
     Friend WithEvents _label4 As System.Windows.Forms.Label
     Friend WithEvents _panel8 As System.Windows.Forms.Panel
-    Friend WithEvents _overwriteCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents _sameFolderCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents _targetFolderButton As System.Windows.Forms.Button
     Friend WithEvents _processButton As System.Windows.Forms.Button
-    Friend WithEvents _targetFolderTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents _targetFolderCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents _mainTableLayout As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents _fileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _addFilesMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _addFolderMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents _toolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents _exitMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents _toolsMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents _startFindReplaceMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents _toolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents _toolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
@@ -129,12 +119,7 @@ Partial Public Class MainForm
     Friend WithEvents _tableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents _filesPanel As System.Windows.Forms.Panel
     Friend WithEvents _tableLayoutPanel3 As System.Windows.Forms.TableLayoutPanel
-    Friend WithEvents _addFilesButton As System.Windows.Forms.Button
-    Friend WithEvents _addFolderButton As System.Windows.Forms.Button
-    Friend WithEvents _removeSelectedButton As System.Windows.Forms.Button
-    Friend WithEvents _clearFileListButton As System.Windows.Forms.Button
     Friend WithEvents _panel31 As System.Windows.Forms.Panel
-    Friend WithEvents _filesLabel As System.Windows.Forms.Label
     Friend WithEvents _filesListView As System.Windows.Forms.ListView
     Friend WithEvents _columnHeader4 As System.Windows.Forms.ColumnHeader
     Friend WithEvents _columnHeader6 As System.Windows.Forms.ColumnHeader
@@ -142,23 +127,13 @@ Partial Public Class MainForm
     Friend WithEvents _statusStrip As System.Windows.Forms.StatusStrip
     Friend WithEvents _statusLabel1 As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents _statusLabel2 As System.Windows.Forms.ToolStripStatusLabel
-    Friend WithEvents _folderOptionButton As System.Windows.Forms.Button
-    Friend WithEvents _openTargetButton As System.Windows.Forms.Button
     Friend WithEvents _panel6 As System.Windows.Forms.Panel
     Friend WithEvents _label18 As System.Windows.Forms.Label
-    Friend WithEvents _suffixTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents _suffixLabel As System.Windows.Forms.Label
     Friend WithEvents _searchDirectoryPanel As System.Windows.Forms.Panel
     Friend WithEvents _allFilesSerialCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents _showSerialCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents _optionsGroupBox As System.Windows.Forms.GroupBox
-    Friend WithEvents _loadOnlyComboBox As System.Windows.Forms.ComboBox
-    Friend WithEvents _loadOnlyCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents _changeFolderButton As System.Windows.Forms.Button
-    Friend WithEvents _nativeDirectoryRadioButton As System.Windows.Forms.RadioButton
-    Friend WithEvents _allDirectoriesRadioButton As System.Windows.Forms.RadioButton
     Friend WithEvents _panel82 As System.Windows.Forms.Panel
-    Friend WithEvents _selectedDirectoryLabel As System.Windows.Forms.Label
     Friend WithEvents _label64 As System.Windows.Forms.Label
     Friend WithEvents _wordFilesCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents _panel10 As System.Windows.Forms.Panel
@@ -168,7 +143,6 @@ Partial Public Class MainForm
     Friend WithEvents _panel80 As System.Windows.Forms.Panel
     Friend WithEvents _panel81 As System.Windows.Forms.Panel
     Friend WithEvents _cancelSerialButton As System.Windows.Forms.Button
-    Friend WithEvents _loadFilesButton As System.Windows.Forms.Button
     Friend WithEvents _panel83 As System.Windows.Forms.Panel
     Friend WithEvents _label63 As System.Windows.Forms.Label
     Friend WithEvents _panel1 As System.Windows.Forms.Panel
@@ -181,10 +155,7 @@ Partial Public Class MainForm
     Friend WithEvents _processStatusLabel As System.Windows.Forms.Label
     Friend WithEvents _label11 As System.Windows.Forms.Label
     Friend WithEvents _mainPanel2 As System.Windows.Forms.Panel
-    Friend WithEvents _settingsButton As System.Windows.Forms.Button
-    Friend WithEvents _otpPanel As System.Windows.Forms.Panel
     Friend WithEvents _label6 As System.Windows.Forms.Label
-    Friend WithEvents _detailLabel As System.Windows.Forms.Label
 
 End Class
 

@@ -9,7 +9,7 @@ Public Class ConvertTests
         Dim folder As String = driver.MakeFolder("a.ppt", "b.pptx")
         File.WriteAllText(Path.Combine(folder, "broken.ppt"), "not a presentation")
         driver.OpenFromFolder(folder, "a.ppt", "b.pptx", "broken.ppt")
-        driver.Form.StartButton.PerformClick()
+        driver.Form.AddFilesButton.PerformClick()
         Return folder
     End Function
 
@@ -23,22 +23,22 @@ Public Class ConvertTests
             Dim form As MainForm = driver.Form
             Dim folder As String = ListThreeFiles(driver)
             Dim target As String = Path.Combine(driver.MakeFolder(), "odp")
-            form.InputTextBox.Text = target
-            form.CloseButton.PerformClick()
-            Assert.True(form.SecondPanel.Visible)
-            form.FirstButton.PerformClick()
-            Assert.False(form.SecondPanel.Visible)
-            form.RootMenuItemSix.PerformClick()
-            form.ThirdButton.PerformClick()
+            form.TargetFolderTextBox.Text = target
+            form.FolderOptionButton.PerformClick()
+            Assert.True(form.ConvertPanel.Visible)
+            form.CancelConvertButton.PerformClick()
+            Assert.False(form.ConvertPanel.Visible)
+            form.ConvertMenuItem.PerformClick()
+            form.ConvertButton.PerformClick()
 
-            Assert.False(form.SecondPanel.Visible)
+            Assert.False(form.ConvertPanel.Visible)
             Assert.Equal({"a.odp", "b.odp"}, Directory.GetFiles(target).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(n) n))
             Assert.Equal(File.ReadAllBytes(Path.Combine(folder, "b.pptx")), File.ReadAllBytes(Path.Combine(target, "b.odp")))
             Assert.StartsWith(StringTable.GetString126(), Status(form, 0))
             Assert.StartsWith(StringTable.GetString126(), Status(form, 1))
             Assert.Equal(StringTable.GetString129(), Status(form, 2))
             Assert.Equal(Color.DarkRed, form.ItemList.Items(2).ForeColor)
-            Assert.True(form.HelpButton.Enabled)
+            Assert.True(form.OpenTargetButton.Enabled)
         End Using
     End Sub
 
@@ -47,13 +47,13 @@ Public Class ConvertTests
         Using driver As New FormDriver()
             Dim form As MainForm = driver.Form
             Dim folder As String = ListThreeFiles(driver)
-            form.InputTextBox.Text = driver.MakeFolder()
-            form.SecondCheckBox.Checked = True
-            form.DetailTextBox.Text = "-copy"
-            form.FirstCheckBox.Checked = False
+            form.TargetFolderTextBox.Text = driver.MakeFolder()
+            form.SameFolderCheckBox.Checked = True
+            form.SuffixTextBox.Text = "-copy"
+            form.OverwriteCheckBox.Checked = False
             File.WriteAllText(Path.Combine(folder, "b-copy.odp"), "kept")
-            form.CloseButton.PerformClick()
-            form.ThirdButton.PerformClick()
+            form.FolderOptionButton.PerformClick()
+            form.ConvertButton.PerformClick()
 
             Assert.True(File.Exists(Path.Combine(folder, "a-copy.odp")))
             Assert.Equal("kept", File.ReadAllText(Path.Combine(folder, "b-copy.odp")))
@@ -61,9 +61,9 @@ Public Class ConvertTests
             Assert.Equal(Color.DarkRed, form.ItemList.Items(1).ForeColor)
             Assert.StartsWith(StringTable.GetString126(), Status(form, 0))
 
-            form.FirstCheckBox.Checked = True
-            form.CloseButton.PerformClick()
-            form.ThirdButton.PerformClick()
+            form.OverwriteCheckBox.Checked = True
+            form.FolderOptionButton.PerformClick()
+            form.ConvertButton.PerformClick()
             Assert.Equal(File.ReadAllBytes(Path.Combine(folder, "b.pptx")), File.ReadAllBytes(Path.Combine(folder, "b-copy.odp")))
         End Using
     End Sub
@@ -73,13 +73,13 @@ Public Class ConvertTests
         Using driver As New FormDriver()
             Dim form As MainForm = driver.Form
             Dim picked As String = driver.MakeFolder()
-            form.CloseButton.PerformClick()
+            form.FolderOptionButton.PerformClick()
             driver.FolderToPick = picked
-            form.SecondButton.PerformClick()
-            Assert.Equal(picked, form.InputTextBox.Text)
+            form.TargetFolderButton.PerformClick()
+            Assert.Equal(picked, form.TargetFolderTextBox.Text)
             driver.FolderToPick = Nothing
-            form.SecondButton.PerformClick()
-            Assert.Equal(picked, form.InputTextBox.Text)
+            form.TargetFolderButton.PerformClick()
+            Assert.Equal(picked, form.TargetFolderTextBox.Text)
         End Using
     End Sub
 
@@ -90,22 +90,22 @@ Public Class ConvertTests
             Dim log As String = Path.Combine(driver.MakeFolder(), "opened.log")
             Environment.SetEnvironmentVariable("OPENED_FOLDERS_LOG", log)
             ListThreeFiles(driver)
-            form.InputTextBox.Text = driver.MakeFolder()
-            form.CloseButton.PerformClick()
-            form.ThirdButton.PerformClick()
-            form.HelpButton.PerformClick()
+            form.TargetFolderTextBox.Text = driver.MakeFolder()
+            form.FolderOptionButton.PerformClick()
+            form.ConvertButton.PerformClick()
+            form.OpenTargetButton.PerformClick()
             For wait As Integer = 1 To 50
                 If File.Exists(log) Then Exit For
                 Threading.Thread.Sleep(100)
             Next
-            Assert.Equal(form.InputTextBox.Text, File.ReadAllText(log).Trim())
+            Assert.Equal(form.TargetFolderTextBox.Text, File.ReadAllText(log).Trim())
         End Using
     End Sub
 
     <Fact>
     Public Sub ExitClosesTheWindow()
         Using driver As New FormDriver()
-            driver.Form.RootMenuItemFour.PerformClick()
+            driver.Form.ExitMenuItem.PerformClick()
             Assert.True(driver.Form.IsDisposed)
         End Using
     End Sub

@@ -6,14 +6,14 @@ Public Class StartTests
             Assert.True(form.Visible)
             Assert.Equal(3, form.ItemList.Columns.Count)
             Assert.Equal(0, form.ItemList.Items.Count)
-            For Each button As Button In {form.StartButton, form.StopButton, form.ResetButton, form.BrowseButton, form.CloseButton}
+            For Each button As Button In {form.AddFilesButton, form.AddFolderButton, form.RemoveSelectedButton, form.ClearFileListButton, form.FolderOptionButton}
                 Assert.True(button.Visible And button.Enabled)
             Next
-            Assert.False(form.HelpButton.Enabled)
-            Assert.NotNull(form.StartButton.Image)
+            Assert.False(form.OpenTargetButton.Enabled)
+            Assert.NotNull(form.AddFilesButton.Image)
             Assert.Equal(3, form.MainMenuStrip.Items.Count)
-            Assert.Equal(4, form.RootMenuItem.DropDownItems.Count)
-            Assert.False(form.SecondPanel.Visible Or form.SettingsPanel.Visible)
+            Assert.Equal(4, form.FileMenuItem.DropDownItems.Count)
+            Assert.False(form.ConvertPanel.Visible Or form.SettingsPanel.Visible)
         End Using
     End Sub
 End Class
