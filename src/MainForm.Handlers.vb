@@ -22,7 +22,7 @@ Partial Public Class MainForm
     Public CaseSensitive As Boolean = False
     Public AutoSort As Boolean = False
     Private IsDirty As Boolean = False
-    Private _currentFileName2 As String = StringTable.GetString37()
+    Private _sourceFileName As String = StringTable.GetString37()
     Private _currentExtension As String = StringTable.GetString37()
     Private _defaultPath As String = StringTable.GetString37()
 
@@ -76,7 +76,7 @@ Partial Public Class MainForm
         Dim maxfiles As Integer = _foundFiles.Length - 1
         Dim currentcount As Object
         Dim FullPath As String
-        Dim dispalyname As String
+        Dim displayName As String
         Dim prefix As String
         Dim ExtensionSource As String
 
@@ -90,7 +90,6 @@ Partial Public Class MainForm
             End If
         End If
         ' The status count starts from the items already listed.
-        currentcount = 0
         currentcount = ItemList.Items.Count
 
         For i = 0 To maxfiles
@@ -108,15 +107,15 @@ Partial Public Class MainForm
             If CancelRequested Then Exit Sub
             FullPath = _foundFiles(i)
 
-            dispalyname = System.IO.Path.GetFileName(FullPath)
-            prefix = Mid(dispalyname, 1, 2)
+            displayName = System.IO.Path.GetFileName(FullPath)
+            prefix = Mid(displayName, 1, 2)
 
             If prefix = StringTable.GetString82() Then Continue For
 
             ' The extension is lowercased, so both accepted extensions must compare in lower case.
             ExtensionSource = System.IO.Path.GetExtension(FullPath).ToLower
             If ExtensionSource = StringTable.GetString83() Or ExtensionSource = StringTable.GetString84() Then
-                AddListItem(ItemList, 0, dispalyname, FullPath)
+                AddListItem(ItemList, 0, displayName, FullPath)
             End If
             ' The count grows for every file examined, including ones with other extensions, but
             ' not for names skipped by the prefix test.
@@ -204,18 +203,18 @@ Partial Public Class MainForm
         ItemList.BeginUpdate()
         If System.IO.Directory.Exists(SelectedDirectoryLabel.Text) Then
             Dim nestedlevel As Integer
-            Dim customà As String = StringTable.GetString96()
+            Dim filePattern As String = StringTable.GetString96()
 
             ' When AllFilesCheckBox is unchecked, the two boxes below choose the pattern.
             ' LoadOnlyCheckBox wins when both are checked.
             If AllFilesCheckBox.Checked = False Then
-                customà = StringTable.GetString37()
+                filePattern = StringTable.GetString37()
                 If PresentationFilesCheckBox.Checked = True Then
-                    customà = StringTable.GetString96()
+                    filePattern = StringTable.GetString96()
                 End If
 
                 If LoadOnlyCheckBox.Checked = True Then
-                    customà = StringTable.GetString97() & LoadOnlyComboBox.Text
+                    filePattern = StringTable.GetString97() & LoadOnlyComboBox.Text
                 End If
             End If
             nestedlevel = 0
@@ -230,16 +229,16 @@ Partial Public Class MainForm
                 numFolders = 1
                 curIndex = 0
 
-                Dim direcciones0 As String
+                Dim folder As String
                 Do
-                    direcciones0 = doneFolders(curIndex)
+                    folder = doneFolders(curIndex)
 
                     Try
                         ' Each folder's files are handed to the worker, and the loop waits for it
                         ' before reading the next folder. _foundFiles is shared with
                         ' AddFilesToList, and calling RunWorkerAsync while the worker is busy
                         ' throws.
-                        _foundFiles = CustomDirectory.GetFiles(direcciones0, customà.Replace(StringTable.GetString97(), StringTable.GetString98()), nestedlevel)
+                        _foundFiles = CustomDirectory.GetFiles(folder, filePattern.Replace(StringTable.GetString97(), StringTable.GetString98()), nestedlevel)
                         If _foundFiles.Length > 0 Then
                             ScanWorker.RunWorkerAsync()
                             Do While ScanWorker.IsBusy
@@ -259,7 +258,7 @@ Partial Public Class MainForm
                     ' If listing subfolders fails, the error is swallowed. That folder's files are
                     ' still listed, but its children are not walked.
                     Try
-                        _foundFiles = Directory.GetDirectories(direcciones0)
+                        _foundFiles = Directory.GetDirectories(folder)
                         If _foundFiles.Length > 0 Then
                             numFolders = numFolders + _foundFiles.Length
                             doneFolders.AddRange(_foundFiles)
@@ -271,7 +270,7 @@ Partial Public Class MainForm
                 Loop While curIndex < numFolders
             Else
                 Try
-                    _foundFiles = CustomDirectory.GetFiles(SelectedDirectoryLabel.Text, customà.Replace(StringTable.GetString97(), StringTable.GetString98()), nestedlevel)
+                    _foundFiles = CustomDirectory.GetFiles(SelectedDirectoryLabel.Text, filePattern.Replace(StringTable.GetString97(), StringTable.GetString98()), nestedlevel)
 
                     If _foundFiles.Length > 0 Then
                         ScanWorker.RunWorkerAsync()
@@ -331,8 +330,7 @@ Partial Public Class MainForm
         If ItemList.Items.Count < 1 Then
             MsgBox(StringTable.GetString102(), MsgBoxStyle.OkOnly)
         Else
-            Dim result As MsgBoxResult = MsgBox(StringTable.GetString100(), MsgBoxStyle.YesNo, StringTable.GetString101())
-            If result = MsgBoxResult.Yes Then
+            If MsgBox(StringTable.GetString100(), MsgBoxStyle.YesNo, StringTable.GetString101()) = MsgBoxResult.Yes Then
                 ItemList.Items.Clear()
                 OpenTargetButton.Enabled = False
             End If
@@ -370,9 +368,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub OnListKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles ItemList.KeyDown
-        Dim action As String
-        action = e.KeyCode.ToString
-        If action = StringTable.GetString107() Then
+        If e.KeyCode.ToString = StringTable.GetString107() Then
             Dim item As ListViewItem
             For Each item In ItemList.SelectedItems
                 ItemList.Items.Remove(item)
@@ -450,32 +446,32 @@ Partial Public Class MainForm
 
 #End Region
     Public Function CheckRegistryKeys() As Boolean
-        Dim ky As RegistryKey = Nothing
+        Dim rootKey As RegistryKey = Nothing
         Dim oWSHShell As Object
-        Dim okey As Object
-        Dim jj As Object
+        Dim keyPath As Object
+        Dim shellValue As Object
         oWSHShell = CreateObject(StringTable.GetString108(), StringTable.GetString37())
-        okey = StringTable.GetString109()
+        keyPath = StringTable.GetString109()
         ' Errors from here on are ignored, but a failure in CreateObject above still throws.
         On Error Resume Next
-        jj = CallByName(oWSHShell, StringTable.GetString110(), CallType.Get, okey & StringTable.GetString111())
-        MessageBox.Show(StringTable.GetString112() + jj.ToString)
+        shellValue = CallByName(oWSHShell, StringTable.GetString110(), CallType.Get, keyPath & StringTable.GetString111())
+        MessageBox.Show(StringTable.GetString112() + shellValue.ToString)
 
-        ky = Registry.LocalMachine.OpenSubKey(StringTable.GetString113())
-        If Not ky Is Nothing Then
+        rootKey = Registry.LocalMachine.OpenSubKey(StringTable.GetString113())
+        If Not rootKey Is Nothing Then
             Dim key_valuename As RegistryKey = Nothing
 
             If key_valuename Is Nothing Then
-                key_valuename = ky.OpenSubKey(StringTable.GetString114())
+                key_valuename = rootKey.OpenSubKey(StringTable.GetString114())
             End If
 
             If Not key_valuename Is Nothing Then
                 Dim key_options As RegistryKey = key_valuename.OpenSubKey(StringTable.GetString115())
                 If Not key_options Is Nothing Then
-                    Dim valuenames() As String = key_options.GetSubKeyNames
+                    Dim subkeyNames() As String = key_options.GetSubKeyNames
                     MessageBox.Show(StringTable.GetString116())
-                    For Each tt As String In valuenames
-                        MessageBox.Show(tt)
+                    For Each subkeyName As String In subkeyNames
+                        MessageBox.Show(subkeyName)
                     Next
                     key_options.Close()
                 Else
@@ -485,11 +481,11 @@ Partial Public Class MainForm
             Else
                 MessageBox.Show(StringTable.GetString117())
             End If
-            ky.Close()
+            rootKey.Close()
         End If
 
 
-        If jj = StringTable.GetString118() Then
+        If shellValue = StringTable.GetString118() Then
             CheckRegistryKeys = True
         Else
             CheckRegistryKeys = True
@@ -544,14 +540,14 @@ Partial Public Class MainForm
             item.ForeColor = Color.AliceBlue
 
             ' SubItems(1) holds the source path stored by AddListItem.
-            _currentFileName2 = item.SubItems(1).Text
+            _sourceFileName = item.SubItems(1).Text
             ' Keeps the first three characters of the extension, including the dot. For example,
             ' ".PPTX" becomes ".pp".
-            _currentExtension = Mid(System.IO.Path.GetExtension(_currentFileName2), 1, 3).ToLower
+            _currentExtension = Mid(System.IO.Path.GetExtension(_sourceFileName), 1, 3).ToLower
             _currentItem = item
             item.SubItems(2).Text = StringTable.GetString120()
-            StatusTimeLabel.Text = StringTable.GetString74() & item.Text & StringTable.GetString121() & CStr(item.Index + 1) & StringTable.GetString122() & CStr(ItemList.Items.Count)
-            ProgressLabel.Text = StringTable.GetString74() & CStr(CurrentIndex) & StringTable.GetString123() & CStr(ItemList.Items.Count)
+            StatusTimeLabel.Text = StringTable.GetString74() & item.Text & StringTable.GetString121() & (item.Index + 1) & StringTable.GetString122() & ItemList.Items.Count
+            ProgressLabel.Text = StringTable.GetString74() & CurrentIndex & StringTable.GetString123() & ItemList.Items.Count
             StartTime = Now
 
 
@@ -656,16 +652,16 @@ Partial Public Class MainForm
     Private Const SaveAsOpenDocumentPresentation As Integer = 35
 
     ''' <summary>
-    ''' Converts _currentFileName2 on ConvertWorker's thread. The output is named after the source
+    ''' Converts _sourceFileName on ConvertWorker's thread. The output is named after the source
     ''' plus SuffixTextBox's suffix, in TargetFolderTextBox's folder when TargetFolderCheckBox is
     ''' checked, else (or when SameFolderCheckBox is checked) beside the source. An existing output
     ''' is overwritten only when OverwriteCheckBox is checked. Any failure sets _errorOccurred.
     ''' </summary>
     Private Sub ProcessSelectedFile()
         Try
-            _outputFolder = Path.GetDirectoryName(_currentFileName2)
+            _outputFolder = Path.GetDirectoryName(_sourceFileName)
             If TargetFolderCheckBox.Checked And Not SameFolderCheckBox.Checked Then _outputFolder = TargetFolderTextBox.Text
-            Dim target As String = Path.Combine(_outputFolder, Path.GetFileNameWithoutExtension(_currentFileName2) & SuffixTextBox.Text & StringTable.GetString342())
+            Dim target As String = Path.Combine(_outputFolder, Path.GetFileNameWithoutExtension(_sourceFileName) & SuffixTextBox.Text & StringTable.GetString342())
             If File.Exists(target) And Not OverwriteCheckBox.Checked Then
                 SetItemProperty(ItemList, _currentItem.SubItems(2), StringTable.GetString128())
                 _errorOccurred = True
@@ -685,7 +681,7 @@ Partial Public Class MainForm
         ' The single argument is the file name joined with _replaceText. It is passed under the
         ' parameter name in the last array, not by position. The opened presentation goes into
         ' _comBook.
-        _comBook = _comApp.GetType().InvokeMember(StringTable.GetString131(), BindingFlags.InvokeMethod, Nothing, _comApp, New Object() {_currentFileName2 & _replaceText}, Nothing, Nothing, New String() {StringTable.GetString132()})
+        _comBook = _comApp.GetType().InvokeMember(StringTable.GetString131(), BindingFlags.InvokeMethod, Nothing, _comApp, New Object() {_sourceFileName & _replaceText}, Nothing, Nothing, New String() {StringTable.GetString132()})
     End Sub
 #End Region
 End Class
