@@ -77,14 +77,14 @@ Partial Class MainForm
         Me.DetailTitleLabel = New System.Windows.Forms.Label()
         Me.SuffixTextBox = New System.Windows.Forms.TextBox()
         Me.SuffixLabel = New System.Windows.Forms.Label()
-        Me.ThirdPanel = New System.Windows.Forms.Panel()
-        Me.FourthPanel = New System.Windows.Forms.Panel()
-        Me.FifthPanel = New System.Windows.Forms.Panel()
-        Me.SixthPanel = New System.Windows.Forms.Panel()
-        Me.SeventhPanel = New System.Windows.Forms.Panel()
-        Me.EighthPanel = New System.Windows.Forms.Panel()
+        Me.SameFolderSeparatorPanel = New System.Windows.Forms.Panel()
+        Me.ConvertTopBorderPanel = New System.Windows.Forms.Panel()
+        Me.ConvertBottomBorderPanel = New System.Windows.Forms.Panel()
+        Me.ConvertRightBorderPanel = New System.Windows.Forms.Panel()
+        Me.ConvertLeftBorderPanel = New System.Windows.Forms.Panel()
+        Me.TargetFolderSeparatorPanel = New System.Windows.Forms.Panel()
         Me.CaptionLabel = New System.Windows.Forms.Label()
-        Me.NinthPanel = New System.Windows.Forms.Panel()
+        Me.CaptionSeparatorPanel = New System.Windows.Forms.Panel()
         Me.OverwriteCheckBox = New System.Windows.Forms.CheckBox()
         Me.SameFolderCheckBox = New System.Windows.Forms.CheckBox()
         Me.CancelConvertButton = New System.Windows.Forms.Button()
@@ -769,14 +769,14 @@ Partial Class MainForm
         Me.ConvertPanel.Controls.Add(Me.DetailTitleLabel)
         Me.ConvertPanel.Controls.Add(Me.SuffixTextBox)
         Me.ConvertPanel.Controls.Add(Me.SuffixLabel)
-        Me.ConvertPanel.Controls.Add(Me.ThirdPanel)
-        Me.ConvertPanel.Controls.Add(Me.FourthPanel)
-        Me.ConvertPanel.Controls.Add(Me.FifthPanel)
-        Me.ConvertPanel.Controls.Add(Me.SixthPanel)
-        Me.ConvertPanel.Controls.Add(Me.SeventhPanel)
-        Me.ConvertPanel.Controls.Add(Me.EighthPanel)
+        Me.ConvertPanel.Controls.Add(Me.SameFolderSeparatorPanel)
+        Me.ConvertPanel.Controls.Add(Me.ConvertTopBorderPanel)
+        Me.ConvertPanel.Controls.Add(Me.ConvertBottomBorderPanel)
+        Me.ConvertPanel.Controls.Add(Me.ConvertRightBorderPanel)
+        Me.ConvertPanel.Controls.Add(Me.ConvertLeftBorderPanel)
+        Me.ConvertPanel.Controls.Add(Me.TargetFolderSeparatorPanel)
         Me.ConvertPanel.Controls.Add(Me.CaptionLabel)
-        Me.ConvertPanel.Controls.Add(Me.NinthPanel)
+        Me.ConvertPanel.Controls.Add(Me.CaptionSeparatorPanel)
         Me.ConvertPanel.Controls.Add(Me.OverwriteCheckBox)
         Me.ConvertPanel.Controls.Add(Me.SameFolderCheckBox)
         Me.ConvertPanel.Controls.Add(Me.CancelConvertButton)
@@ -829,57 +829,57 @@ Partial Class MainForm
         Me.SuffixLabel.TabIndex = 73
         Me.SuffixLabel.Text = StringTable.GetString277()
         '
-        'ThirdPanel
+        'SameFolderSeparatorPanel
         '
-        Me.ThirdPanel.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.ThirdPanel.Location = New System.Drawing.Point(-7, 141)
-        Me.ThirdPanel.Name = StringTable.GetString278()
-        Me.ThirdPanel.Size = New System.Drawing.Size(390, 1)
-        Me.ThirdPanel.TabIndex = 72
+        Me.SameFolderSeparatorPanel.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.SameFolderSeparatorPanel.Location = New System.Drawing.Point(-7, 141)
+        Me.SameFolderSeparatorPanel.Name = StringTable.GetString278()
+        Me.SameFolderSeparatorPanel.Size = New System.Drawing.Size(390, 1)
+        Me.SameFolderSeparatorPanel.TabIndex = 72
         '
-        'FourthPanel
+        'ConvertTopBorderPanel
         '
-        Me.FourthPanel.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.FourthPanel.Dock = System.Windows.Forms.DockStyle.Top
-        Me.FourthPanel.Location = New System.Drawing.Point(3, 0)
-        Me.FourthPanel.Name = StringTable.GetString279()
-        Me.FourthPanel.Size = New System.Drawing.Size(371, 3)
-        Me.FourthPanel.TabIndex = 71
+        Me.ConvertTopBorderPanel.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.ConvertTopBorderPanel.Dock = System.Windows.Forms.DockStyle.Top
+        Me.ConvertTopBorderPanel.Location = New System.Drawing.Point(3, 0)
+        Me.ConvertTopBorderPanel.Name = StringTable.GetString279()
+        Me.ConvertTopBorderPanel.Size = New System.Drawing.Size(371, 3)
+        Me.ConvertTopBorderPanel.TabIndex = 71
         '
-        'FifthPanel
+        'ConvertBottomBorderPanel
         '
-        Me.FifthPanel.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.FifthPanel.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.FifthPanel.Location = New System.Drawing.Point(3, 237)
-        Me.FifthPanel.Name = StringTable.GetString280()
-        Me.FifthPanel.Size = New System.Drawing.Size(371, 3)
-        Me.FifthPanel.TabIndex = 70
+        Me.ConvertBottomBorderPanel.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.ConvertBottomBorderPanel.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.ConvertBottomBorderPanel.Location = New System.Drawing.Point(3, 237)
+        Me.ConvertBottomBorderPanel.Name = StringTable.GetString280()
+        Me.ConvertBottomBorderPanel.Size = New System.Drawing.Size(371, 3)
+        Me.ConvertBottomBorderPanel.TabIndex = 70
         '
-        'SixthPanel
+        'ConvertRightBorderPanel
         '
-        Me.SixthPanel.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.SixthPanel.Dock = System.Windows.Forms.DockStyle.Right
-        Me.SixthPanel.Location = New System.Drawing.Point(374, 0)
-        Me.SixthPanel.Name = StringTable.GetString281()
-        Me.SixthPanel.Size = New System.Drawing.Size(3, 240)
-        Me.SixthPanel.TabIndex = 66
+        Me.ConvertRightBorderPanel.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.ConvertRightBorderPanel.Dock = System.Windows.Forms.DockStyle.Right
+        Me.ConvertRightBorderPanel.Location = New System.Drawing.Point(374, 0)
+        Me.ConvertRightBorderPanel.Name = StringTable.GetString281()
+        Me.ConvertRightBorderPanel.Size = New System.Drawing.Size(3, 240)
+        Me.ConvertRightBorderPanel.TabIndex = 66
         '
-        'SeventhPanel
+        'ConvertLeftBorderPanel
         '
-        Me.SeventhPanel.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.SeventhPanel.Dock = System.Windows.Forms.DockStyle.Left
-        Me.SeventhPanel.Location = New System.Drawing.Point(0, 0)
-        Me.SeventhPanel.Name = StringTable.GetString282()
-        Me.SeventhPanel.Size = New System.Drawing.Size(3, 240)
-        Me.SeventhPanel.TabIndex = 65
+        Me.ConvertLeftBorderPanel.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.ConvertLeftBorderPanel.Dock = System.Windows.Forms.DockStyle.Left
+        Me.ConvertLeftBorderPanel.Location = New System.Drawing.Point(0, 0)
+        Me.ConvertLeftBorderPanel.Name = StringTable.GetString282()
+        Me.ConvertLeftBorderPanel.Size = New System.Drawing.Size(3, 240)
+        Me.ConvertLeftBorderPanel.TabIndex = 65
         '
-        'EighthPanel
+        'TargetFolderSeparatorPanel
         '
-        Me.EighthPanel.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.EighthPanel.Location = New System.Drawing.Point(-8, 109)
-        Me.EighthPanel.Name = StringTable.GetString283()
-        Me.EighthPanel.Size = New System.Drawing.Size(390, 1)
-        Me.EighthPanel.TabIndex = 24
+        Me.TargetFolderSeparatorPanel.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.TargetFolderSeparatorPanel.Location = New System.Drawing.Point(-8, 109)
+        Me.TargetFolderSeparatorPanel.Name = StringTable.GetString283()
+        Me.TargetFolderSeparatorPanel.Size = New System.Drawing.Size(390, 1)
+        Me.TargetFolderSeparatorPanel.TabIndex = 24
         '
         'CaptionLabel
         '
@@ -893,13 +893,13 @@ Partial Class MainForm
         Me.CaptionLabel.TabIndex = 23
         Me.CaptionLabel.Text = StringTable.GetString285()
         '
-        'NinthPanel
+        'CaptionSeparatorPanel
         '
-        Me.NinthPanel.BackColor = System.Drawing.Color.LightSteelBlue
-        Me.NinthPanel.Location = New System.Drawing.Point(-8, 30)
-        Me.NinthPanel.Name = StringTable.GetString286()
-        Me.NinthPanel.Size = New System.Drawing.Size(390, 2)
-        Me.NinthPanel.TabIndex = 22
+        Me.CaptionSeparatorPanel.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.CaptionSeparatorPanel.Location = New System.Drawing.Point(-8, 30)
+        Me.CaptionSeparatorPanel.Name = StringTable.GetString286()
+        Me.CaptionSeparatorPanel.Size = New System.Drawing.Size(390, 2)
+        Me.CaptionSeparatorPanel.TabIndex = 22
         '
         'OverwriteCheckBox
         '

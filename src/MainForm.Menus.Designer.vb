@@ -21,14 +21,14 @@ Partial Class MainForm
     Friend WithEvents ConvertWorker As System.ComponentModel.BackgroundWorker
     Friend WithEvents MainPanel As System.Windows.Forms.Panel
     Friend WithEvents ConvertPanel As System.Windows.Forms.Panel
-    Friend WithEvents ThirdPanel As System.Windows.Forms.Panel
-    Friend WithEvents FourthPanel As System.Windows.Forms.Panel
-    Friend WithEvents FifthPanel As System.Windows.Forms.Panel
-    Friend WithEvents SixthPanel As System.Windows.Forms.Panel
-    Friend WithEvents SeventhPanel As System.Windows.Forms.Panel
-    Friend WithEvents EighthPanel As System.Windows.Forms.Panel
+    Friend WithEvents SameFolderSeparatorPanel As System.Windows.Forms.Panel
+    Friend WithEvents ConvertTopBorderPanel As System.Windows.Forms.Panel
+    Friend WithEvents ConvertBottomBorderPanel As System.Windows.Forms.Panel
+    Friend WithEvents ConvertRightBorderPanel As System.Windows.Forms.Panel
+    Friend WithEvents ConvertLeftBorderPanel As System.Windows.Forms.Panel
+    Friend WithEvents TargetFolderSeparatorPanel As System.Windows.Forms.Panel
     Friend WithEvents CaptionLabel As System.Windows.Forms.Label
-    Friend WithEvents NinthPanel As System.Windows.Forms.Panel
+    Friend WithEvents CaptionSeparatorPanel As System.Windows.Forms.Panel
     Friend WithEvents OverwriteCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents SameFolderCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents CancelConvertButton As System.Windows.Forms.Button
